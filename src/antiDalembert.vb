@@ -1,0 +1,292 @@
+''' <summary>
+''' Panel for one anti-d'Alembert tracker holding six parallel games; index mapping is 0 red, 1
+''' black, 2 odd, 3 even, 4 low (1-18), 5 high (19-36), and every handler below must keep it.
+''' </summary>
+Public Class antiDalembert
+
+    Public systemRulety As New systemAntiDalembert
+
+
+    Public ReadOnly Property KolikSerieHrat()
+        Get
+            ' The spinner range 2 to 30 always fits in a Byte.
+            Return CByte(NumericUpDown_kolik_serii.Value)
+        End Get
+    End Property
+
+
+    Public ReadOnly Property prvniSazka()
+        Get
+            ' The spinner range 1 to 9999 always fits in an Integer.
+            Return CInt(NumericUpDown_prvni_sazka.Value)
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Only the two known language values set the label; any other value leaves the previous text
+    ''' in place.
+    ''' </summary>
+    Public Sub vyberTypuSazeni(ByVal pozadi As Object, ByVal textCesky As String, ByVal textAnglicky As String)
+
+        BackgroundImage = pozadi
+
+        Select Case vybranyJazyk
+            Case cAJazyky.anglicky
+                LabelTypSazeni.Text = textAnglicky
+            Case cAJazyky.cesky
+                LabelTypSazeni.Text = textCesky
+        End Select
+
+    End Sub
+
+
+    Private Sub RadioButton_suda_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton_suda.CheckedChanged
+
+        vyberTypuSazeni(My.Resources.barvafialova, My.Resources.jCesky.Suda, My.Resources.jAnglicky.Suda)
+        vyplnFormular(systemRulety.hra(3).serieAktualni, systemRulety.hra(3).serieProfit, systemRulety.hra(3).celkemProfit, systemRulety.hra(3).serieSazka)
+    End Sub
+
+    Private Sub RadioButton_cerna_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton_cerna.CheckedChanged
+
+        vyberTypuSazeni(My.Resources.barvacerna, My.Resources.jCesky.Cerna, My.Resources.jAnglicky.Cerna)
+        vyplnFormular(systemRulety.hra(1).serieAktualni, systemRulety.hra(1).serieProfit, systemRulety.hra(1).celkemProfit, systemRulety.hra(1).serieSazka)
+
+    End Sub
+
+
+    Private Sub RadioButton_cervena_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton_cervena.CheckedChanged
+
+        vyberTypuSazeni(My.Resources.barvacervena, My.Resources.jCesky.Cervena, My.Resources.jAnglicky.Cervena)
+        vyplnFormular(systemRulety.hra(0).serieAktualni, systemRulety.hra(0).serieProfit, systemRulety.hra(0).celkemProfit, systemRulety.hra(0).serieSazka)
+
+    End Sub
+
+    Private Sub RadioButton_licha_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton_licha.CheckedChanged
+
+        vyberTypuSazeni(My.Resources.barvamodra, My.Resources.jCesky.Licha, My.Resources.jAnglicky.Licha)
+        vyplnFormular(systemRulety.hra(2).serieAktualni, systemRulety.hra(2).serieProfit, systemRulety.hra(2).celkemProfit, systemRulety.hra(2).serieSazka)
+
+    End Sub
+
+    Private Sub RadioButton_nizka_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton_nizka.CheckedChanged
+
+        ' Low and high pass the same range text for both languages.
+        vyberTypuSazeni(My.Resources.barvaoraznzova, "1-18", "1-18")
+        vyplnFormular(systemRulety.hra(4).serieAktualni, systemRulety.hra(4).serieProfit, systemRulety.hra(4).celkemProfit, systemRulety.hra(4).serieSazka)
+    End Sub
+
+    Private Sub RadioButton_vysoka_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton_vysoka.CheckedChanged
+
+        vyberTypuSazeni(My.Resources.barvazelena, "19-36", "19-36")
+        vyplnFormular(systemRulety.hra(5).serieAktualni, systemRulety.hra(5).serieProfit, systemRulety.hra(5).celkemProfit, systemRulety.hra(5).serieSazka)
+    End Sub
+
+    ''' <summary>
+    ''' Base stake and series count are copied into all six games before the first selection, so the
+    ''' display triggered by checking black already sees the configured values.
+    ''' </summary>
+    Private Sub martingale_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        systemRulety.hra(3).zakladniSazka = prvniSazka
+        systemRulety.hra(3).ZakladniSerie = KolikSerieHrat
+
+        systemRulety.hra(2).zakladniSazka = prvniSazka
+        systemRulety.hra(2).ZakladniSerie = KolikSerieHrat
+
+        systemRulety.hra(1).zakladniSazka = prvniSazka
+        systemRulety.hra(1).ZakladniSerie = KolikSerieHrat
+
+
+        systemRulety.hra(0).zakladniSazka = prvniSazka
+        systemRulety.hra(0).ZakladniSerie = KolikSerieHrat
+
+        systemRulety.hra(4).zakladniSazka = prvniSazka
+        systemRulety.hra(4).ZakladniSerie = KolikSerieHrat
+
+        systemRulety.hra(5).zakladniSazka = prvniSazka
+        systemRulety.hra(5).ZakladniSerie = KolikSerieHrat
+
+        ' Checking black raises its CheckedChanged, which paints the initial numbers.
+        RadioButton_cerna.Checked = True
+    End Sub
+
+    ''' <summary>
+    ''' Every spin advances all six games, not just the selected one; only the selected game is then
+    ''' repainted.
+    ''' </summary>
+    Public Sub start()
+
+        systemRulety.tah = deklarace._cRuleta.vylosovaneCislo
+        systemRulety.vypoctiTah()
+
+        If RadioButton_suda.Checked Then
+            vyplnFormular(systemRulety.hra(3).serieAktualni, systemRulety.hra(3).serieProfit, systemRulety.hra(3).celkemProfit, systemRulety.hra(3).serieSazka)
+        End If
+
+        If RadioButton_licha.Checked Then
+            vyplnFormular(systemRulety.hra(2).serieAktualni, systemRulety.hra(2).serieProfit, systemRulety.hra(2).celkemProfit, systemRulety.hra(2).serieSazka)
+        End If
+
+        If RadioButton_cerna.Checked Then
+            vyplnFormular(systemRulety.hra(1).serieAktualni, systemRulety.hra(1).serieProfit, systemRulety.hra(1).celkemProfit, systemRulety.hra(1).serieSazka)
+        End If
+
+        If RadioButton_cervena.Checked Then
+            vyplnFormular(systemRulety.hra(0).serieAktualni, systemRulety.hra(0).serieProfit, systemRulety.hra(0).celkemProfit, systemRulety.hra(0).serieSazka)
+        End If
+
+        If RadioButton_nizka.Checked Then
+            vyplnFormular(systemRulety.hra(4).serieAktualni, systemRulety.hra(4).serieProfit, systemRulety.hra(4).celkemProfit, systemRulety.hra(4).serieSazka)
+        End If
+
+        If RadioButton_vysoka.Checked Then
+
+            vyplnFormular(systemRulety.hra(5).serieAktualni, systemRulety.hra(5).serieProfit, systemRulety.hra(5).celkemProfit, systemRulety.hra(5).serieSazka)
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' The zero checks are needed because the "#" placeholders print nothing for 0, which would
+    ''' leave the label blank; 1150 formats as "1 150".
+    ''' </summary>
+    Private Sub vyplnFormular(ByVal serieaktualni As Byte, ByVal serieProfit As Single, ByVal celkemProfit As Single, ByVal serieSazka As Single)
+        LabelSerie.Text = serieaktualni
+
+        If serieProfit = 0 Then
+            LabelSerieProfit.Text = "0"
+        Else
+            LabelSerieProfit.Text = Format(serieProfit, "# ###")
+        End If
+        If celkemProfit = 0 Then
+            LabelCelkovyProfit.Text = "0"
+        Else
+            LabelCelkovyProfit.Text = Format(celkemProfit, "# ###")
+        End If
+
+        LabelVsaditKolik.Text = Format(serieSazka, "# ###")
+    End Sub
+
+    ''' <summary>
+    ''' Setting Checked to True on an already checked button raises no CheckedChanged, so black is
+    ''' first unchecked to force its handler to repaint from the reset game.
+    ''' </summary>
+    Private Sub vymazCislaNaFormulari()
+        If RadioButton_cerna.Checked Then
+            RadioButton_cerna.Checked = False
+            RadioButton_cerna.Checked = True
+        Else
+            RadioButton_cerna.Checked = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Changing the series count resets the progress of all six games, not only the selected one.
+    ''' </summary>
+    Private Sub NumericUpDown_kolik_serii_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_kolik_serii.ValueChanged
+        systemRulety.hra(3).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(2).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(1).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(0).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(4).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(5).ZakladniSerie = KolikSerieHrat
+
+        ' The reset must come after the new series count is stored so the games restart with it.
+        systemRulety.vynulujVse()
+        vymazCislaNaFormulari()
+    End Sub
+
+    ''' <summary>
+    ''' Changing the first stake likewise resets all six games after storing the new base stake.
+    ''' </summary>
+    Private Sub NumericUpDown_prvni_sazka_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_prvni_sazka.ValueChanged
+        systemRulety.hra(3).zakladniSazka = prvniSazka
+        systemRulety.hra(2).zakladniSazka = prvniSazka
+        systemRulety.hra(1).zakladniSazka = prvniSazka
+        systemRulety.hra(0).zakladniSazka = prvniSazka
+        systemRulety.hra(4).zakladniSazka = prvniSazka
+        systemRulety.hra(5).zakladniSazka = prvniSazka
+
+        systemRulety.vynulujVse()
+        vymazCislaNaFormulari()
+    End Sub
+
+    Private Sub ČernáToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ČernáToolStripMenuItem.Click
+        RadioButton_cerna.Checked = True
+    End Sub
+
+    Private Sub ČervenáToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ČervenáToolStripMenuItem.Click
+        RadioButton_cervena.Checked = True
+    End Sub
+
+    Private Sub LicháToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LicháToolStripMenuItem.Click
+        RadioButton_licha.Checked = True
+    End Sub
+
+    Private Sub SudáToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SudáToolStripMenuItem.Click
+        RadioButton_suda.Checked = True
+    End Sub
+
+    Private Sub NízkáToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NízkáToolStripMenuItem.Click
+        RadioButton_nizka.Checked = True
+    End Sub
+
+    Private Sub VysokáToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VysokáToolStripMenuItem.Click
+        RadioButton_vysoka.Checked = True
+    End Sub
+
+    ''' <summary>
+    ''' Clears all six games and shows black, whichever bet type was selected before.
+    ''' </summary>
+    Private Sub VynulujToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VynulujToolStripMenuItem.Click
+        systemRulety.vynulujVse()
+        vymazCislaNaFormulari()
+    End Sub
+
+    ''' <summary>
+    ''' Low and high menu items and buttons are not touched here; they keep their numeric range text
+    ''' in either language. LabelTypSazeni keeps its current language until another bet type is
+    ''' selected.
+    ''' </summary>
+    Public Sub zmenJazyk(ByVal jakyJazyk As Byte)
+        Select Case jakyJazyk
+            Case cAJazyky.cesky
+                Label5.Text = My.Resources.jCesky.CelkovyZisk
+
+                RadioButton_cerna.Text = My.Resources.jCesky.Cerna
+                RadioButton_cervena.Text = My.Resources.jCesky.Cervena
+                RadioButton_licha.Text = My.Resources.jCesky.Licha
+                RadioButton_suda.Text = My.Resources.jCesky.Suda
+
+                ČernáToolStripMenuItem.Text = My.Resources.jCesky.Cerna
+                ČervenáToolStripMenuItem.Text = My.Resources.jCesky.Cervena
+                LicháToolStripMenuItem.Text = My.Resources.jCesky.Licha
+                SudáToolStripMenuItem.Text = My.Resources.jCesky.Suda
+                VynulujToolStripMenuItem.Text = My.Resources.jCesky.Vymaž
+                Label1.Text = My.Resources.jCesky.HranaSerie
+                Label3.Text = My.Resources.jCesky.ProfitVSerii
+                Label8.Text = My.Resources.jCesky.PrvniSazka
+                Label7.Text = My.Resources.jCesky.KolikSerii
+
+            Case cAJazyky.anglicky
+                Label5.Text = My.Resources.jAnglicky.CelkovyZisk
+
+                RadioButton_cerna.Text = My.Resources.jAnglicky.Cerna
+                RadioButton_cervena.Text = My.Resources.jAnglicky.Cervena
+                RadioButton_licha.Text = My.Resources.jAnglicky.Licha
+                RadioButton_suda.Text = My.Resources.jAnglicky.Suda
+
+                ČernáToolStripMenuItem.Text = My.Resources.jAnglicky.Cerna
+                ČervenáToolStripMenuItem.Text = My.Resources.jAnglicky.Cervena
+                LicháToolStripMenuItem.Text = My.Resources.jAnglicky.Licha
+                SudáToolStripMenuItem.Text = My.Resources.jAnglicky.Suda
+                VynulujToolStripMenuItem.Text = My.Resources.jAnglicky.Vymaž
+                Label1.Text = My.Resources.jAnglicky.HranaSerie
+                Label3.Text = My.Resources.jAnglicky.ProfitVSerii
+                Label8.Text = My.Resources.jAnglicky.PrvniSazka
+                Label7.Text = My.Resources.jAnglicky.KolikSerii
+
+
+        End Select
+    End Sub
+End Class

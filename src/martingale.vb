@@ -1,0 +1,293 @@
+Public Class martingale
+
+    ''' <summary>
+    ''' The hra indices map to bets as follows: 0 red, 1 black, 2 odd, 3 even, 4 1-18, 5 19-36. The
+    ''' handlers, start and the Load code must all keep this mapping.
+    ''' </summary>
+    Public systemRulety As New systemMartingale
+    
+    ''' <summary>
+    ''' Declared without As, so it returns Object. The designer range 2-30 keeps the Byte conversion
+    ''' from overflowing.
+    ''' </summary>
+    Public ReadOnly Property KolikSerieHrat()
+        Get
+            Return Convert.ToByte(NumericUpDown_kolik_serii.Value)
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Also returns Object. The designer range 1-9999 fits Int32.
+    ''' </summary>
+    Public ReadOnly Property prvniSazka()
+        Get
+            Return Convert.ToInt32(NumericUpDown_prvni_sazka.Value)
+        End Get
+    End Property
+
+
+    ''' <summary>
+    ''' Language 1 is Czech and 2 is English. Any other value changes only the background and leaves
+    ''' the label text as it was. pozadi must be an Image at run time, because it is assigned to
+    ''' BackgroundImage.
+    ''' </summary>
+    Public Sub vyberTypuSazeni(ByVal pozadi As Object, ByVal textCesky As String, ByVal textAnglicky As String)
+        Me.BackgroundImage = pozadi
+        Select Case deklarace.vybranyJazyk
+
+            Case 2
+                LabelTypSazeni.Text = textAnglicky
+            Case 1
+                LabelTypSazeni.Text = textCesky
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' None of the CheckedChanged handlers test Checked, so each one also runs for the button being
+    ''' cleared. Every switch of bet therefore fills the form more than once.
+    ''' </summary>
+    Private Sub RadioButton_suda_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton_suda.CheckedChanged
+
+        vyberTypuSazeni(My.Resources.Resources.barvafialova, My.Resources.jCesky.Suda, My.Resources.jAnglicky.Suda)
+        vyplnFormular(systemRulety.hra(3).serieAktualni, systemRulety.hra(3).serieProfit, systemRulety.hra(3).celkemProfit, systemRulety.hra(3).serieSazka)
+    End Sub
+
+    Private Sub RadioButton_cerna_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton_cerna.CheckedChanged
+
+        vyberTypuSazeni(My.Resources.Resources.barvacerna, My.Resources.jCesky.Cerna, My.Resources.jAnglicky.Cerna)
+        vyplnFormular(systemRulety.hra(1).serieAktualni, systemRulety.hra(1).serieProfit, systemRulety.hra(1).celkemProfit, systemRulety.hra(1).serieSazka)
+    End Sub
+
+    Private Sub RadioButton_cervena_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton_cervena.CheckedChanged
+
+        vyberTypuSazeni(My.Resources.Resources.barvacervena, My.Resources.jCesky.Cervena, My.Resources.jAnglicky.Cervena)
+        vyplnFormular(systemRulety.hra(0).serieAktualni, systemRulety.hra(0).serieProfit, systemRulety.hra(0).celkemProfit, systemRulety.hra(0).serieSazka)
+    End Sub
+
+    Private Sub RadioButton_licha_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton_licha.CheckedChanged
+
+        vyberTypuSazeni(My.Resources.Resources.barvamodra, My.Resources.jCesky.Licha, My.Resources.jAnglicky.Licha)
+        vyplnFormular(systemRulety.hra(2).serieAktualni, systemRulety.hra(2).serieProfit, systemRulety.hra(2).celkemProfit, systemRulety.hra(2).serieSazka)
+
+    End Sub
+
+    Private Sub RadioButton_nizka_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton_nizka.CheckedChanged
+        vyberTypuSazeni(My.Resources.Resources.barvaoraznzova, "1-18", "1-18")
+        vyplnFormular(systemRulety.hra(4).serieAktualni, systemRulety.hra(4).serieProfit, systemRulety.hra(4).celkemProfit, systemRulety.hra(4).serieSazka)
+    End Sub
+
+    Private Sub RadioButton_vysoka_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton_vysoka.CheckedChanged
+
+        vyberTypuSazeni(My.Resources.Resources.barvazelena, "19-36", "19-36")
+        vyplnFormular(systemRulety.hra(5).serieAktualni, systemRulety.hra(5).serieProfit, systemRulety.hra(5).celkemProfit, systemRulety.hra(5).serieSazka)
+    End Sub
+
+    ''' <summary>
+    ''' All six bets get the base stake and series length before black is checked. The first display
+    ''' therefore already uses the configured values.
+    ''' </summary>
+    Private Sub martingale_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        systemRulety.hra(3).zakladniSazka = prvniSazka
+        systemRulety.hra(3).ZakladniSerie = KolikSerieHrat
+
+
+        systemRulety.hra(2).zakladniSazka = prvniSazka
+        systemRulety.hra(2).ZakladniSerie = KolikSerieHrat
+
+        systemRulety.hra(1).zakladniSazka = prvniSazka
+        systemRulety.hra(1).ZakladniSerie = KolikSerieHrat
+
+        systemRulety.hra(0).zakladniSazka = prvniSazka
+        systemRulety.hra(0).ZakladniSerie = KolikSerieHrat
+
+        systemRulety.hra(4).zakladniSazka = prvniSazka
+        systemRulety.hra(4).ZakladniSerie = KolikSerieHrat
+
+        systemRulety.hra(5).zakladniSazka = prvniSazka
+        systemRulety.hra(5).ZakladniSerie = KolikSerieHrat
+
+        ' Setting this raises CheckedChanged, which fills the form for the first time.
+        RadioButton_cerna.Checked = True
+    End Sub
+
+    ''' <summary>
+    ''' tah is set before vypoctiTah runs, so the calculation works on this spin's drawn number.
+    ''' Afterwards only the selected bet is redrawn.
+    ''' </summary>
+    Public Sub start()
+        Me.systemRulety.tah = deklarace._cRuleta.vylosovaneCislo
+
+        systemRulety.vypoctiTah()
+        If RadioButton_suda.Checked Then
+            vyplnFormular(systemRulety.hra(3).serieAktualni, systemRulety.hra(3).serieProfit, systemRulety.hra(3).celkemProfit, systemRulety.hra(3).serieSazka)
+        End If
+        If RadioButton_licha.Checked Then
+            vyplnFormular(systemRulety.hra(2).serieAktualni, systemRulety.hra(2).serieProfit, systemRulety.hra(2).celkemProfit, systemRulety.hra(2).serieSazka)
+        End If
+
+
+        If RadioButton_cerna.Checked Then
+            vyplnFormular(systemRulety.hra(1).serieAktualni, systemRulety.hra(1).serieProfit, systemRulety.hra(1).celkemProfit, systemRulety.hra(1).serieSazka)
+        End If
+
+        If RadioButton_cervena.Checked Then
+            vyplnFormular(systemRulety.hra(0).serieAktualni, systemRulety.hra(0).serieProfit, systemRulety.hra(0).celkemProfit, systemRulety.hra(0).serieSazka)
+        End If
+        If RadioButton_nizka.Checked Then
+            vyplnFormular(systemRulety.hra(4).serieAktualni, systemRulety.hra(4).serieProfit, systemRulety.hra(4).celkemProfit, systemRulety.hra(4).serieSazka)
+        End If
+        If RadioButton_vysoka.Checked Then
+            vyplnFormular(systemRulety.hra(5).serieAktualni, systemRulety.hra(5).serieProfit, systemRulety.hra(5).celkemProfit, systemRulety.hra(5).serieSazka)
+        End If
+
+
+    End Sub
+
+    ''' <summary>
+    ''' The "# ###" format has no decimal places, so the Single values are shown rounded to whole
+    ''' numbers, for example 1150 as "1 150".
+    ''' </summary>
+    Private Sub vyplnFormular(ByVal serieaktualni As Byte, ByVal serieProfit As Single, ByVal celkemProfit As Single, ByVal serieSazka As Single)
+        LabelSerie.Text = serieaktualni
+        ' With "# ###" a value of zero formats to an empty string, so zero is written out as "0"
+        ' explicitly.
+        If serieProfit = 0 Then
+            LabelSerieProfit.Text = "0"
+        Else
+            LabelSerieProfit.Text = Format(serieProfit, "# ###")
+        End If
+
+
+        If celkemProfit = 0 Then
+            LabelCelkovyProfit.Text = "0"
+        Else
+            LabelCelkovyProfit.Text = Format(celkemProfit, "# ###")
+        End If
+
+        LabelVsaditKolik.Text = Format(serieSazka, "# ###")
+
+    End Sub
+
+    ''' <summary>
+    ''' Setting Checked to True on a button that is already checked raises no CheckedChanged, so
+    ''' black is cleared first and then checked again. This forces its handler to run and redraw the
+    ''' form from the freshly reset values.
+    ''' </summary>
+    Private Sub vymazCislaNaFormulari()
+        If RadioButton_cerna.Checked Then
+            RadioButton_cerna.Checked = False
+            RadioButton_cerna.Checked = True
+        Else
+            RadioButton_cerna.Checked = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A new series length applies to all six bets and resets every bet's progress, not only the
+    ''' selected one.
+    ''' </summary>
+    Private Sub NumericUpDown_kolik_serii_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDown_kolik_serii.ValueChanged
+        systemRulety.hra(3).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(2).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(1).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(0).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(4).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(5).ZakladniSerie = KolikSerieHrat
+
+        systemRulety.vynulujVse()
+        vymazCislaNaFormulari()
+    End Sub
+
+    ''' <summary>
+    ''' A new first stake likewise resets all six bets before the form is redrawn.
+    ''' </summary>
+    Private Sub NumericUpDown_prvni_sazka_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDown_prvni_sazka.ValueChanged
+        systemRulety.hra(3).zakladniSazka = prvniSazka
+        systemRulety.hra(2).zakladniSazka = prvniSazka
+        systemRulety.hra(1).zakladniSazka = prvniSazka
+        systemRulety.hra(0).zakladniSazka = prvniSazka
+        systemRulety.hra(4).zakladniSazka = prvniSazka
+        systemRulety.hra(5).zakladniSazka = prvniSazka
+
+        systemRulety.vynulujVse()
+        vymazCislaNaFormulari()
+    End Sub
+
+#Region "Menu"
+
+    Private Sub ČernáToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ČernáToolStripMenuItem.Click
+        RadioButton_cerna.Checked = True
+    End Sub
+
+    Private Sub ČervenáToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ČervenáToolStripMenuItem.Click
+        RadioButton_cervena.Checked = True
+    End Sub
+
+    Private Sub LicháToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LicháToolStripMenuItem.Click
+        RadioButton_licha.Checked = True
+    End Sub
+
+    Private Sub SudáToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SudáToolStripMenuItem.Click
+        RadioButton_suda.Checked = True
+    End Sub
+
+    Private Sub NízkáToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NízkáToolStripMenuItem.Click
+        RadioButton_nizka.Checked = True
+    End Sub
+
+    Private Sub VysokáToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VysokáToolStripMenuItem.Click
+        RadioButton_vysoka.Checked = True
+    End Sub
+
+    Private Sub VynulujToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VynulujToolStripMenuItem.Click
+        systemRulety.vynulujVse()
+        vymazCislaNaFormulari()
+    End Sub
+
+#End Region
+
+
+    ''' <summary>
+    ''' The 1-18 and 19-36 texts are the same in both languages, so they are not switched here.
+    ''' </summary>
+    Public Sub zmenJazyk(ByVal jakyJazyk As Byte)
+        Select Case jakyJazyk
+            Case 1
+                Label5.Text = My.Resources.jCesky.CelkovyZisk
+                RadioButton_cerna.Text = My.Resources.jCesky.Cerna
+                RadioButton_cervena.Text = My.Resources.jCesky.Cervena
+                RadioButton_licha.Text = My.Resources.jCesky.Licha
+                RadioButton_suda.Text = My.Resources.jCesky.Suda
+
+                ČernáToolStripMenuItem.Text = My.Resources.jCesky.Cerna
+                ČervenáToolStripMenuItem.Text = My.Resources.jCesky.Cervena
+                LicháToolStripMenuItem.Text = My.Resources.jCesky.Licha
+                SudáToolStripMenuItem.Text = My.Resources.jCesky.Suda
+                VynulujToolStripMenuItem.Text = My.Resources.jCesky.Vymaž
+
+                Label1.Text = My.Resources.jCesky.HranaSerie
+                Label3.Text = My.Resources.jCesky.ProfitVSerii
+                Label8.Text = My.Resources.jCesky.PrvniSazka
+                Label7.Text = My.Resources.jCesky.KolikSerii
+            Case 2
+                Label5.Text = My.Resources.jAnglicky.CelkovyZisk
+                RadioButton_cerna.Text = My.Resources.jAnglicky.Cerna
+                RadioButton_cervena.Text = My.Resources.jAnglicky.Cervena
+                RadioButton_licha.Text = My.Resources.jAnglicky.Licha
+                RadioButton_suda.Text = My.Resources.jAnglicky.Suda
+
+                ČernáToolStripMenuItem.Text = My.Resources.jAnglicky.Cerna
+                ČervenáToolStripMenuItem.Text = My.Resources.jAnglicky.Cervena
+                LicháToolStripMenuItem.Text = My.Resources.jAnglicky.Licha
+                SudáToolStripMenuItem.Text = My.Resources.jAnglicky.Suda
+                VynulujToolStripMenuItem.Text = My.Resources.jAnglicky.Vymaž
+
+                Label1.Text = My.Resources.jAnglicky.HranaSerie
+                Label3.Text = My.Resources.jAnglicky.ProfitVSerii
+                Label8.Text = My.Resources.jAnglicky.PrvniSazka
+                Label7.Text = My.Resources.jAnglicky.KolikSerii
+
+        End Select
+    End Sub
+
+End Class

@@ -1,0 +1,277 @@
+''' <summary>
+''' Panel for one Oscar's grind run. It tracks six even-money bets in systemRulety.hra: 0 red, 1
+''' black, 2 odd, 3 even, 4 for 1-18, 5 for 19-36. Every handler below relies on this index order.
+''' </summary>
+Public Class oscar
+
+    Public systemRulety As New systemOscar
+
+
+    ''' <summary>
+    ''' Declared without a type, so it returns Object. The Byte fits because the control allows only
+    ''' 2 to 30.
+    ''' </summary>
+    Public ReadOnly Property KolikSerieHrat()
+        Get
+            Return CByte(NumericUpDown_kolik_serii.Value)
+        End Get
+
+    End Property
+    ''' <summary>
+    ''' Declared without a type, so it returns Object. The control limits the value to 1 through
+    ''' 9999.
+    ''' </summary>
+    Public ReadOnly Property prvniSazka()
+        Get
+            Return CInt(NumericUpDown_prvni_sazka.Value)
+        End Get
+    End Property
+    ''' <summary>
+    ''' Language 1 shows the Czech text and 2 the English. Any other value changes the background
+    ''' but leaves the old label text.
+    ''' </summary>
+    Public Sub vyberTypuSazeni(ByVal pozadi As System.Drawing.Image, ByVal textCesky As String, ByVal textAnglicky As String)
+        Me.BackgroundImage = pozadi
+
+        Select Case deklarace.vybranyJazyk
+            Case Is = 2
+                LabelTypSazeni.Text = textAnglicky
+            Case Is = 1
+                LabelTypSazeni.Text = textCesky
+        End Select
+
+    End Sub
+
+    ''' <summary>
+    ''' The radio handlers do not test Checked. Each one also runs when its own button is cleared.
+    ''' </summary>
+    Private Sub RadioButton_suda_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_suda.CheckedChanged
+        vyberTypuSazeni(My.Resources.barvafialova, My.Resources.jCesky.Suda, My.Resources.jAnglicky.Suda)
+        vyplnFormular(systemRulety.hra(3).serieAktualni, systemRulety.hra(3).serieProfit, systemRulety.hra(3).celkemProfit, systemRulety.hra(3).serieSazka)
+    End Sub
+
+    Private Sub RadioButton_cerna_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_cerna.CheckedChanged
+        vyberTypuSazeni(My.Resources.barvacerna, My.Resources.jCesky.Cerna, My.Resources.jAnglicky.Cerna)
+        vyplnFormular(systemRulety.hra(1).serieAktualni, systemRulety.hra(1).serieProfit, systemRulety.hra(1).celkemProfit, systemRulety.hra(1).serieSazka)
+
+    End Sub
+
+    Private Sub RadioButton_cervena_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_cervena.CheckedChanged
+        vyberTypuSazeni(My.Resources.barvacervena, My.Resources.jCesky.Cervena, My.Resources.jAnglicky.Cervena)
+        vyplnFormular(systemRulety.hra(0).serieAktualni, systemRulety.hra(0).serieProfit, systemRulety.hra(0).celkemProfit, systemRulety.hra(0).serieSazka)
+
+    End Sub
+
+    Private Sub RadioButton_licha_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_licha.CheckedChanged
+        vyberTypuSazeni(My.Resources.barvamodra, My.Resources.jCesky.Licha, My.Resources.jAnglicky.Licha)
+        vyplnFormular(systemRulety.hra(2).serieAktualni, systemRulety.hra(2).serieProfit, systemRulety.hra(2).celkemProfit, systemRulety.hra(2).serieSazka)
+
+    End Sub
+
+    Private Sub RadioButton_nizka_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_nizka.CheckedChanged
+        vyberTypuSazeni(My.Resources.barvaoraznzova, "1-18", "1-18")
+        vyplnFormular(systemRulety.hra(4).serieAktualni, systemRulety.hra(4).serieProfit, systemRulety.hra(4).celkemProfit, systemRulety.hra(4).serieSazka)
+
+    End Sub
+
+    Private Sub RadioButton_vysoka_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_vysoka.CheckedChanged
+        vyberTypuSazeni(My.Resources.barvazelena, "19-36", "19-36")
+        vyplnFormular(systemRulety.hra(5).serieAktualni, systemRulety.hra(5).serieProfit, systemRulety.hra(5).celkemProfit, systemRulety.hra(5).serieSazka)
+
+    End Sub
+    ''' <summary>
+    ''' Every game gets the stake and series count before black is checked. The first display then
+    ''' comes from configured values. No radio button is checked in the designer, so this line also
+    ''' makes the first selection.
+    ''' </summary>
+    Private Sub martingale_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        systemRulety.hra(3).zakladniSazka = prvniSazka
+        systemRulety.hra(3).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(2).zakladniSazka = prvniSazka
+        systemRulety.hra(2).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(1).zakladniSazka = prvniSazka
+        systemRulety.hra(1).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(0).zakladniSazka = prvniSazka
+        systemRulety.hra(0).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(4).zakladniSazka = prvniSazka
+        systemRulety.hra(4).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(5).zakladniSazka = prvniSazka
+        systemRulety.hra(5).ZakladniSerie = KolikSerieHrat
+
+        RadioButton_cerna.Checked = True
+    End Sub
+
+    ''' <summary>
+    ''' vypoctiTah must run after tah is set and before the labels are refilled. Only the checked
+    ''' bet's numbers are shown.
+    ''' </summary>
+    Public Sub start()
+        systemRulety.tah = deklarace._cRuleta.vylosovaneCislo
+        systemRulety.vypoctiTah()
+        If RadioButton_suda.Checked = True Then
+            vyplnFormular(systemRulety.hra(3).serieAktualni, systemRulety.hra(3).serieProfit, systemRulety.hra(3).celkemProfit, systemRulety.hra(3).serieSazka)
+        End If
+        If RadioButton_licha.Checked = True Then
+            vyplnFormular(systemRulety.hra(2).serieAktualni, systemRulety.hra(2).serieProfit, systemRulety.hra(2).celkemProfit, systemRulety.hra(2).serieSazka)
+        End If
+        If RadioButton_cerna.Checked = True Then
+            vyplnFormular(systemRulety.hra(1).serieAktualni, systemRulety.hra(1).serieProfit, systemRulety.hra(1).celkemProfit, systemRulety.hra(1).serieSazka)
+        End If
+        If RadioButton_cervena.Checked = True Then
+            vyplnFormular(systemRulety.hra(0).serieAktualni, systemRulety.hra(0).serieProfit, systemRulety.hra(0).celkemProfit, systemRulety.hra(0).serieSazka)
+        End If
+        If RadioButton_nizka.Checked = True Then
+            vyplnFormular(systemRulety.hra(4).serieAktualni, systemRulety.hra(4).serieProfit, systemRulety.hra(4).celkemProfit, systemRulety.hra(4).serieSazka)
+        End If
+        If RadioButton_vysoka.Checked = True Then
+            vyplnFormular(systemRulety.hra(5).serieAktualni, systemRulety.hra(5).serieProfit, systemRulety.hra(5).celkemProfit, systemRulety.hra(5).serieSazka)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' "# ###" has no required digit, so a zero would print with no digits. That is why zero is
+    ''' written as "0" directly. Fractions are rounded away. Digits beyond the pattern go to the
+    ''' leftmost "#", so 1150 shows as "1 150" and 1234567 as "1234 567".
+    ''' </summary>
+    Private Sub vyplnFormular(ByVal serieaktualni As Byte, ByVal serieProfit As Single, ByVal celkemProfit As Single, ByVal serieSazka As Single)
+        LabelSerie.Text = serieaktualni
+        If serieProfit = 0 Then
+            LabelSerieProfit.Text = "0"
+        Else
+            LabelSerieProfit.Text = Format(serieProfit, "# ###")
+        End If
+
+        If celkemProfit = 0 Then
+            LabelCelkovyProfit.Text = "0"
+        Else
+            LabelCelkovyProfit.Text = Format(celkemProfit, "# ###")
+        End If
+
+        LabelVsaditKolik.Text = Format(serieSazka, "# ###")
+
+    End Sub
+
+    ''' <summary>
+    ''' Redraws the panel for black after a reset. The view always ends on black, whichever bet was
+    ''' shown before.
+    ''' </summary>
+    Private Sub vymazCislaNaFormulari()
+        If RadioButton_cerna.Checked = True Then
+            ' Setting Checked to True while it is already True raises no CheckedChanged. Clearing
+            ' it first makes the black handler run again, so the labels are reloaded from the
+            ' reset game.
+            RadioButton_cerna.Checked = False
+            RadioButton_cerna.Checked = True
+        Else
+            RadioButton_cerna.Checked = True
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' The new count goes to all six games before vynulujVse. Any change of the count discards the
+    ''' shown state and switches the view to black.
+    ''' </summary>
+    Private Sub NumericUpDown_kolik_serii_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_kolik_serii.ValueChanged
+        systemRulety.hra(3).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(2).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(1).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(0).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(4).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(5).ZakladniSerie = KolikSerieHrat
+        systemRulety.vynulujVse()
+        vymazCislaNaFormulari()
+    End Sub
+
+    ''' <summary>
+    ''' The same sequence as the series count, for the first stake.
+    ''' </summary>
+    Private Sub NumericUpDown_prvni_sazka_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_prvni_sazka.ValueChanged
+        systemRulety.hra(3).zakladniSazka = prvniSazka
+        systemRulety.hra(2).zakladniSazka = prvniSazka
+        systemRulety.hra(1).zakladniSazka = prvniSazka
+        systemRulety.hra(0).zakladniSazka = prvniSazka
+        systemRulety.hra(4).zakladniSazka = prvniSazka
+        systemRulety.hra(5).zakladniSazka = prvniSazka
+        systemRulety.vynulujVse()
+        vymazCislaNaFormulari()
+    End Sub
+
+    Private Sub ČernáToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ČernáToolStripMenuItem.Click
+        RadioButton_cerna.Checked = True
+    End Sub
+
+    Private Sub ČervenáToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ČervenáToolStripMenuItem.Click
+        RadioButton_cervena.Checked = True
+    End Sub
+
+    Private Sub LicháToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LicháToolStripMenuItem.Click
+        RadioButton_licha.Checked = True
+    End Sub
+
+    Private Sub SudáToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SudáToolStripMenuItem.Click
+        RadioButton_suda.Checked = True
+    End Sub
+
+    Private Sub NízkáToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NízkáToolStripMenuItem.Click
+        RadioButton_nizka.Checked = True
+    End Sub
+
+    Private Sub VysokáToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VysokáToolStripMenuItem.Click
+        RadioButton_vysoka.Checked = True
+    End Sub
+
+    Private Sub VynulujToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VynulujToolStripMenuItem.Click
+        systemRulety.vynulujVse()
+        vymazCislaNaFormulari()
+    End Sub
+
+    ''' <summary>
+    ''' The 1-18 and 19-36 texts are the same in both languages, so they are not set. LabelTypSazeni
+    ''' is not updated here. It picks up the language on the next bet change, through
+    ''' vyberTypuSazeni.
+    ''' </summary>
+    Public Sub zmenJazyk(ByVal jakyJazyk As Byte)
+        Select Case jakyJazyk
+            Case Is = 1
+                Label5.Text = My.Resources.jCesky.CelkovyZisk
+
+                RadioButton_cerna.Text = My.Resources.jCesky.Cerna
+                RadioButton_cervena.Text = My.Resources.jCesky.Cervena
+                RadioButton_licha.Text = My.Resources.jCesky.Licha
+                RadioButton_suda.Text = My.Resources.jCesky.Suda
+
+                ČernáToolStripMenuItem.Text = My.Resources.jCesky.Cerna
+                ČervenáToolStripMenuItem.Text = My.Resources.jCesky.Cervena
+                LicháToolStripMenuItem.Text = My.Resources.jCesky.Licha
+                SudáToolStripMenuItem.Text = My.Resources.jCesky.Suda
+
+                VynulujToolStripMenuItem.Text = My.Resources.jCesky.Vymaž
+
+                Label1.Text = My.Resources.jCesky.HranaSerie
+                Label3.Text = My.Resources.jCesky.ProfitVSerii
+                Label8.Text = My.Resources.jCesky.PrvniSazka
+                Label7.Text = My.Resources.jCesky.KolikSerii
+            Case Is = 2
+                Label5.Text = My.Resources.jAnglicky.CelkovyZisk
+
+                RadioButton_cerna.Text = My.Resources.jAnglicky.Cerna
+                RadioButton_cervena.Text = My.Resources.jAnglicky.Cervena
+                RadioButton_licha.Text = My.Resources.jAnglicky.Licha
+                RadioButton_suda.Text = My.Resources.jAnglicky.Suda
+
+                ČernáToolStripMenuItem.Text = My.Resources.jAnglicky.Cerna
+                ČervenáToolStripMenuItem.Text = My.Resources.jAnglicky.Cervena
+                LicháToolStripMenuItem.Text = My.Resources.jAnglicky.Licha
+                SudáToolStripMenuItem.Text = My.Resources.jAnglicky.Suda
+
+                VynulujToolStripMenuItem.Text = My.Resources.jAnglicky.Vymaž
+
+                Label1.Text = My.Resources.jAnglicky.HranaSerie
+                Label3.Text = My.Resources.jAnglicky.ProfitVSerii
+                Label8.Text = My.Resources.jAnglicky.PrvniSazka
+                Label7.Text = My.Resources.jAnglicky.KolikSerii
+        End Select
+
+    End Sub
+End Class

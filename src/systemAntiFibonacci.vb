@@ -1,0 +1,167 @@
+''' <summary>
+''' Stakes follow radaFib: a loss moves one term up and a win moves two terms down.
+''' </summary>
+Public Class systemAntiFibonacci
+    Inherits urciTah
+
+
+    Public hra(6) As barva
+    ''' <summary>
+    ''' Filled only up to index ZakladniSerie, at most 255, so the upper slots stay unused.
+    ''' </summary>
+    Private radaFib(1000) As Integer
+
+    Public Structure barva
+        Dim serieSazka As Single
+        Dim celkemProfit As Single
+        Dim serieProfit As Single
+        Dim zakladniSazka As Single
+        Dim ZakladniSerie As Byte
+        Dim serieAktualni As Byte
+    End Structure
+
+    Public Sub vynulujSerieaktualni()
+        hra(CInt(barvaCervena)).serieAktualni = 1
+        hra(CInt(barvaCerna)).serieAktualni = 1
+        hra(CInt(barvaSuda)).serieAktualni = 1
+        hra(CInt(barvaLicha)).serieAktualni = 1
+        hra(CInt(barvaNizka)).serieAktualni = 1
+        hra(CInt(barvaVysoka)).serieAktualni = 1
+    End Sub
+
+    Public Sub vynulujSerieSazka()
+        hra(CInt(barvaCervena)).serieSazka = hra(CInt(barvaCervena)).zakladniSazka
+        hra(CInt(barvaCerna)).serieSazka = hra(CInt(barvaCerna)).zakladniSazka
+        hra(CInt(barvaSuda)).serieSazka = hra(CInt(barvaSuda)).zakladniSazka
+        hra(CInt(barvaLicha)).serieSazka = hra(CInt(barvaLicha)).zakladniSazka
+        hra(CInt(barvaNizka)).serieSazka = hra(CInt(barvaNizka)).zakladniSazka
+        hra(CInt(barvaVysoka)).serieSazka = hra(CInt(barvaVysoka)).zakladniSazka
+    End Sub
+
+    Public Sub vynulujCelkemProfit()
+        hra(CInt(barvaCervena)).celkemProfit = 0
+        hra(CInt(barvaCerna)).celkemProfit = 0
+        hra(CInt(barvaSuda)).celkemProfit = 0
+        hra(CInt(barvaLicha)).celkemProfit = 0
+        hra(CInt(barvaNizka)).celkemProfit = 0
+        hra(CInt(barvaVysoka)).celkemProfit = 0
+    End Sub
+
+    Public Sub vynulujSerieProfit()
+        hra(CInt(barvaCervena)).serieProfit = 0
+        hra(CInt(barvaCerna)).serieProfit = 0
+        hra(CInt(barvaSuda)).serieProfit = 0
+        hra(CInt(barvaLicha)).serieProfit = 0
+        hra(CInt(barvaNizka)).serieProfit = 0
+        hra(CInt(barvaVysoka)).serieProfit = 0
+    End Sub
+
+    Public Sub vynulujVse()
+        vynulujSerieaktualni()
+        vynulujSerieSazka()
+        vynulujCelkemProfit()
+        vynulujSerieProfit()
+    End Sub
+
+    Public Sub vypoctiTah()
+        Dim _blnNecoJeBuzeTrue As Boolean = True
+
+        'Ziskam jestli nahodou nevypadla nula
+        Dim _blnZjistiJeNula As Boolean = jeNula()
+        'Pokud vypadla nula
+        If _blnZjistiJeNula = True Then
+            'prohra vsem
+            prohra(CInt(barvaCervena))
+            prohra(CInt(barvaCerna))
+            prohra(CInt(barvaSuda))
+            prohra(CInt(barvaLicha))
+            prohra(CInt(barvaNizka))
+            prohra(CInt(barvaVysoka))
+            'Pokud nevypadla nula jde se 
+        Else
+            'Zjisteni jestli nahodou nevypadla cerna barva
+            Dim _blnZjistiJeCerna As Boolean = jeCerna()
+            'jestli nevypadla cerna barva
+            If _blnZjistiJeCerna = False Then
+                vyhra(CInt(barvaCervena))
+                prohra(CInt(barvaCerna))
+                'Pokud vypadla cerna barva
+            ElseIf _blnZjistiJeCerna = _blnNecoJeBuzeTrue Then
+                prohra(CInt(barvaCervena))
+                vyhra(CInt(barvaCerna))
+            End If
+
+            Dim _blnZjistiJeSude As Boolean = jeSude()
+            If _blnZjistiJeSude = False Then
+                vyhra(CInt(barvaSuda))
+                prohra(CInt(barvaLicha))
+            ElseIf _blnZjistiJeSude = _blnNecoJeBuzeTrue Then
+                prohra(CInt(barvaSuda))
+                vyhra(CInt(barvaLicha))
+            End If
+
+            Dim _blnZjistiJeNizka As Boolean = jeNizka()
+            If _blnZjistiJeNizka = False Then
+                vyhra(CInt(barvaNizka))
+                prohra(CInt(barvaVysoka))
+            ElseIf _blnZjistiJeNizka = _blnNecoJeBuzeTrue Then
+                prohra(CInt(barvaNizka))
+                vyhra(CInt(barvaVysoka))
+            End If
+        End If
+    End Sub
+
+    Public Sub vyhra(ByVal barva As Byte)
+        hra(barva).celkemProfit += hra(barva).serieSazka
+        naplnRaduFib(1)
+        ' Below step 3 a two-step drop would reach index 0 with stake 0, or underflow the Byte, so
+        ' the series restarts instead. Example with base 10: at step 5 with stake 50, a win adds
+        ' 50 and leaves step 3 with stake 20.
+        If hra(barva).serieAktualni < 3 Then
+            hra(barva).serieAktualni = 1
+            hra(barva).serieProfit = 0
+            hra(barva).serieSazka = hra(barva).zakladniSazka
+        Else
+            hra(barva).serieAktualni -= 2
+            hra(barva).serieProfit += hra(barva).serieSazka
+            hra(barva).serieSazka = radaFib(hra(barva).serieAktualni)
+        End If
+    End Sub
+
+    Public Sub prohra(ByVal barva As Byte)
+        naplnRaduFib(1)
+        ' The loss is booked before the next term is taken. Example with base 10: from step 1 with
+        ' stake 10, two losses give stake 10 at step 2, then 20 at step 3.
+        If hra(barva).serieAktualni < hra(barva).ZakladniSerie Then
+            hra(barva).serieAktualni += 1
+            hra(barva).serieProfit -= hra(barva).serieSazka
+            hra(barva).celkemProfit -= hra(barva).serieSazka
+            hra(barva).serieSazka = radaFib(hra(barva).serieAktualni)
+        ElseIf hra(barva).serieAktualni < 2 Then
+            hra(barva).serieAktualni = 1
+            hra(barva).serieProfit = 0
+            hra(barva).celkemProfit -= hra(barva).serieSazka
+            hra(barva).serieSazka = radaFib(hra(barva).serieAktualni)
+        Else
+            hra(barva).serieAktualni = 1
+            hra(barva).serieProfit = 0
+            hra(barva).celkemProfit -= hra(barva).serieSazka
+            hra(barva).serieSazka = radaFib(hra(barva).serieAktualni)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Always called with 1, so every bet's stakes come from hra(1)'s base stake and series length.
+    ''' CInt rounds a fractional base half to even, so 2.5 becomes 2. Example with base 10 and
+    ''' ZakladniSerie 5: 0, 10, 10, 20, 30, 50. With ZakladniSerie below 2 only indices 0 and 1 are
+    ''' set.
+    ''' </summary>
+    Sub naplnRaduFib(ByVal barva1 As Byte)
+        Dim i As Byte
+        radaFib(0) = 0
+        radaFib(1) = CInt(hra(barva1).zakladniSazka)
+        For i = 2 To hra(barva1).ZakladniSerie
+            radaFib(i) = radaFib(i - 1) + radaFib(i - 2)
+        Next i
+    End Sub
+End Class

@@ -1,0 +1,138 @@
+''' <summary>
+''' Doubles the stake after each loss for up to ZakladniSerie steps. Any win returns to the base
+''' stake.
+''' </summary>
+Public Class systemAntiMantingale
+    Inherits urciTah
+
+
+    Public hra(6) As barva
+
+
+    Public Structure barva
+        Dim serieSazka As Single
+        Dim celkemProfit As Single
+        Dim serieProfit As Single
+        Dim zakladniSazka As Single
+        Dim ZakladniSerie As Byte
+        Dim serieAktualni As Byte
+    End Structure
+
+    Public Sub vynulujSerieaktualni()
+        hra(CInt(barvaCervena)).serieAktualni = 1
+        hra(CInt(barvaCerna)).serieAktualni = 1
+        hra(CInt(barvaSuda)).serieAktualni = 1
+        hra(CInt(barvaLicha)).serieAktualni = 1
+        hra(CInt(barvaNizka)).serieAktualni = 1
+        hra(CInt(barvaVysoka)).serieAktualni = 1
+    End Sub
+
+    Public Sub vynulujSerieSazka()
+        hra(CInt(barvaCervena)).serieSazka = hra(CInt(barvaCervena)).zakladniSazka
+        hra(CInt(barvaCerna)).serieSazka = hra(CInt(barvaCerna)).zakladniSazka
+        hra(CInt(barvaSuda)).serieSazka = hra(CInt(barvaSuda)).zakladniSazka
+        hra(CInt(barvaLicha)).serieSazka = hra(CInt(barvaLicha)).zakladniSazka
+        hra(CInt(barvaNizka)).serieSazka = hra(CInt(barvaNizka)).zakladniSazka
+        hra(CInt(barvaVysoka)).serieSazka = hra(CInt(barvaVysoka)).zakladniSazka
+    End Sub
+
+    Public Sub vynulujCelkemProfit()
+        hra(CInt(barvaCervena)).celkemProfit = 0
+        hra(CInt(barvaCerna)).celkemProfit = 0
+        hra(CInt(barvaSuda)).celkemProfit = 0
+        hra(CInt(barvaLicha)).celkemProfit = 0
+        hra(CInt(barvaNizka)).celkemProfit = 0
+        hra(CInt(barvaVysoka)).celkemProfit = 0
+    End Sub
+
+    Public Sub vynulujSerieProfit()
+        hra(CInt(barvaCervena)).serieProfit = 0
+        hra(CInt(barvaCerna)).serieProfit = 0
+        hra(CInt(barvaSuda)).serieProfit = 0
+        hra(CInt(barvaLicha)).serieProfit = 0
+        hra(CInt(barvaNizka)).serieProfit = 0
+        hra(CInt(barvaVysoka)).serieProfit = 0
+    End Sub
+
+    Public Sub vynulujVse()
+        vynulujSerieaktualni()
+        vynulujSerieSazka()
+        vynulujCelkemProfit()
+        vynulujSerieProfit()
+    End Sub
+
+    Public Sub vypoctiTah()
+        Dim _blnNecoJeBuzeTrue As Boolean = True
+
+        'Ziskam jestli nahodou nevypadla nula
+        Dim _blnZjistiJeNula As Boolean = jeNula()
+        'Pokud vypadla nula
+        If _blnZjistiJeNula = True Then
+            'prohra vsem
+            prohra(CInt(barvaCervena))
+            prohra(CInt(barvaCerna))
+            prohra(CInt(barvaSuda))
+            prohra(CInt(barvaLicha))
+            prohra(CInt(barvaNizka))
+            prohra(CInt(barvaVysoka))
+            'Pokud nevypadla nula jde se 
+        Else
+            'Zjisteni jestli nahodou nevypadla cerna barva
+            Dim _blnZjistiJeCerna As Boolean = jeCerna()
+            'jestli nevypadla cerna barva
+            If _blnZjistiJeCerna = False Then
+                vyhra(CInt(barvaCervena))
+                prohra(CInt(barvaCerna))
+                'Pokud vypadla cerna barva
+            ElseIf _blnZjistiJeCerna = _blnNecoJeBuzeTrue Then
+                prohra(CInt(barvaCervena))
+                vyhra(CInt(barvaCerna))
+            End If
+
+            Dim _blnZjistiJeSude As Boolean = jeSude()
+            If _blnZjistiJeSude = False Then
+                vyhra(CInt(barvaSuda))
+                prohra(CInt(barvaLicha))
+            ElseIf _blnZjistiJeSude = _blnNecoJeBuzeTrue Then
+                prohra(CInt(barvaSuda))
+                vyhra(CInt(barvaLicha))
+            End If
+
+            Dim _blnZjistiJeNizka As Boolean = jeNizka()
+            If _blnZjistiJeNizka = False Then
+                vyhra(CInt(barvaNizka))
+                prohra(CInt(barvaVysoka))
+            ElseIf _blnZjistiJeNizka = _blnNecoJeBuzeTrue Then
+                prohra(CInt(barvaNizka))
+                vyhra(CInt(barvaVysoka))
+            End If
+        End If
+    End Sub
+
+    Public Sub vyhra(ByVal barva As Byte)
+        ' A win ends the series, so serieProfit restarts at 0 instead of taking the win.
+        hra(barva).serieAktualni = 1
+        hra(barva).serieProfit = 0
+        hra(barva).celkemProfit += hra(barva).serieSazka
+        hra(barva).serieSazka = hra(barva).zakladniSazka
+    End Sub
+
+    Public Sub prohra(ByVal barva As Byte)
+        ' The loss is booked before doubling, so it uses the stake actually placed. Example with
+        ' base 10 and ZakladniSerie 3: stakes run 10, 20, 40. A third loss books 40 and resets to
+        ' 10, leaving celkemProfit down 70. The step is capped here, so the Byte never overflows.
+        If hra(barva).serieAktualni < hra(barva).ZakladniSerie Then
+            hra(barva).serieProfit -= hra(barva).serieSazka
+            hra(barva).celkemProfit -= hra(barva).serieSazka
+            hra(barva).serieSazka = hra(barva).serieSazka * 2
+            hra(barva).serieAktualni += 1
+        Else
+            hra(barva).serieAktualni = 1
+            hra(barva).celkemProfit -= hra(barva).serieSazka
+            hra(barva).serieProfit = 0
+            hra(barva).serieSazka = hra(barva).zakladniSazka
+        End If
+
+    End Sub
+
+End Class

@@ -1,0 +1,297 @@
+''' <summary>
+''' Stakes come from a Fibonacci table indexed by the series counter. A loss moves one step up the
+''' table and a win moves two steps down.
+''' </summary>
+Public Class systemFibonacci : Inherits urciTah
+
+
+    Public Structure barva
+        '''<premenné pre jednotlive barvy>
+
+        ''' <summary>
+        ''' akutjálna sázka a naposled sázka v sérií ( jediná rozdielna výška)
+        ''' </summary>
+        ''' <remarks>nemenit nastaveniu</remarks>
+        Public serieSazka As Single
+
+        ''' <summary>
+        ''' celkovy profit za celu hru
+        ''' </summary>
+        ''' <remarks>nemenit nastaveniu</remarks>
+        Public celkemProfit As Single
+
+        ''' <summary>
+        ''' profit v sérií
+        ''' </summary>
+        ''' <remarks>nemenit nastaveniu</remarks>
+        Public serieProfit As Single
+
+        ''' <summary>
+        ''' zakladní sázka aj pri vyhre aj na zaciatku hry 
+        ''' </summary>
+        ''' <remarks>nicim sa nemania ale sa zasadzuju pred zaciatkom</remarks>
+        Public zakladniSazka As Single
+
+        ''' <summary>
+        ''' maximálna dlzka serie (s ktorou ratame) , nemali by sme robi serie dlhšie ako je zásob
+        ''' </summary>
+        ''' <remarks>nastavuje sa pred zaciatkom hry</remarks>
+        Public ZakladniSerie As Byte
+
+        ''' <summary>
+        ''' hodnota barvy a index na urcenie danej barvy v pomocnom poli
+        ''' </summary>
+        Public serieAktualni As Byte
+
+    End Structure
+
+    Public hra(6) As barva
+
+    ''' <summary>
+    ''' With base 10 the table reads 0, 10, 10, 20, 30, 50, 80 for indexes 0 to 6. Entries are whole
+    ''' numbers.
+    ''' </summary>
+    Private radaFib(1000) As Integer
+
+
+    ''' <summary>
+    ''' vynuluj vsetky jednotky len pre tento system
+    ''' </summary>
+    Public Sub vynulujSerieaktualni()
+
+        'vynuluj serieAktualni
+        hra(3).serieAktualni = 1
+        hra(2).serieAktualni = 1
+        hra(1).serieAktualni = 1
+        hra(0).serieAktualni = 1
+        hra(4).serieAktualni = 1
+        hra(5).serieAktualni = 1
+
+
+
+    End Sub
+
+    ''' <summary>
+    ''' naastavý všetkým hráča na začiatku výšku jeho okulovej sázki
+    ''' </summary>
+    Public Sub vynulujSerieSazka()
+        'vynuluj serieSazka
+        hra(3).serieSazka = hra(3).zakladniSazka
+        hra(2).serieSazka = hra(2).zakladniSazka
+        hra(1).serieSazka = hra(1).zakladniSazka
+        hra(0).serieSazka = hra(0).zakladniSazka
+        hra(4).serieSazka = hra(4).zakladniSazka
+        hra(5).serieSazka = hra(5).zakladniSazka
+
+    End Sub
+
+    ''' <summary>
+    ''' všetkým hráčom nastaví profip na  0
+    ''' </summary>
+    Public Sub vynulujCelkemProfit()
+        'vynuluj CelkemProfit
+        hra(3).celkemProfit = 0
+        hra(2).celkemProfit = 0
+        hra(1).celkemProfit = 0
+        hra(0).celkemProfit = 0
+        hra(4).celkemProfit = 0
+        hra(5).celkemProfit = 0
+    End Sub
+
+
+    ''' <summary>
+    ''' všetkým hráčom nastaví profip na  0
+    ''' </summary>
+    ''' <remarks>jea sucast vynulujvis()</remarks>
+    Public Sub vynulujSerieProfit()
+        'vynuluj SerieProfit
+        hra(3).serieProfit = 0
+        hra(2).serieProfit = 0
+        hra(1).serieProfit = 0
+        hra(0).serieProfit = 0
+        hra(4).serieProfit = 0
+        hra(5).serieProfit = 0
+
+    End Sub
+
+    ''' <summary>
+    '''zavola vznuluser vynulujcenekemp vynulupropr
+    ''' </summary>
+    ''' <remarks>resetnite všetko, nuluje sa: serieAktualni, serieSazka, serieprifot, CelekemProfit</remarks>
+    Public Sub vynulujVse()
+        vynulujSerieaktualni()
+        vynulujSerieSazka()
+        vynulujCelkemProfit()
+        vynulujSerieProfit()
+
+    End Sub
+
+    Public Sub vypoctiTah()
+        'vynulovanie vsetkeho vyjma hracej suimy (vyhra, pri prehre)
+        Const JE As Boolean = True
+        'vynulovanie vsetkeho vyjma hracej suimy (vyhra, pri prehre)
+        If (jeNula()) Then
+            prohra(1)
+            prohra(0)
+            prohra(3)
+            prohra(2)
+            prohra(4)
+            prohra(5)
+        Else
+            Select Case jeCerna()
+                Case Not JE
+                    prohra(1)
+                    vyhra(0)
+                Case JE
+                    vyhra(1)
+                    prohra(0)
+            End Select
+            'cerna
+            Select Case jeSude()
+                Case Not JE
+                    prohra(3)
+                    vyhra(2)
+                Case JE
+                    vyhra(3)
+                    prohra(2)
+            End Select
+            'liche
+
+            '1-18
+            Select Case jeNizka()
+                Case Not JE
+                    prohra(4)
+                    vyhra(5)
+                Case JE
+                    vyhra(4)
+                    prohra(5)
+            End Select
+            '19-36
+        End If
+
+    End Sub
+
+
+    ''' <summary>
+    ''' The winning stake is booked first, since both branches below replace it.
+    ''' </summary>
+    Public Sub vyhra(ByVal barva As Byte)
+        'vyhra
+        'pripocitanie vyhry
+        hra(barva).celkemProfit += hra(barva).serieSazka
+
+        'vytvor radu a nastav hraciu sumi, rada slako vyznau hracie sumi, jedno krat vyhry , potom to prejedu vsetkhk zi zacanku po posleny padnuty krat
+        'preto sa prepisuje vzdy kazdy krat ked sa vyolala metoda, lebo hracie sumi mozu byt iné  podla toho ci je to prvá prehra , druha, tretia atd
+        ' a ma dlzku ZAKaldnośerie+! z toho dovdo ze prva cina je 0 ktora sa nikdy nepouzije lebo pri poslednej prehre sa vzdy vynluje
+        'aj ked aj tato myslienka nie je presna (mal som rad len za deku dat 0 lebo prvý list sa nebude pouzivat aj ked uvedna posledna suiam
+        naplnRaduFib(1)
+
+        'odpocitavanie jednotky serieaktualni
+
+        'ak je vyhra posledna aj tak odpocitam jednu a nastavim hracie sumi na rovnu zakladnej, jedine to nebude nastvenie pred akouokel vyhrou
+        If hra(barva).serieAktualni < 3 Then  'nieje to prva, lebo by som nemohol odpocitat 2 jednotky try poslednou padnute,
+            'vycvyhre bola posladna vyhra
+            hra(barva).serieAktualni = 1
+            ' Stepping back two from counter 1 or 2 would leave the table, so the series restarts
+            ' instead. The stake here is this bet's own zakladniSazka, not a table entry.
+            hra(barva).serieProfit = 0 'vynuluj profit
+            hra(barva).serieSazka = hra(barva).zakladniSazka
+        Else
+            ' ak este vyhra nebola posledna, musi sa odpocitat 2 allebo 3,nasedujuca funkcia sa vkladna robi 2 odpocitania,
+            ' ziapisat serieProfit a celkemProfit, ze som stratil kavli padlu hru,
+            hra(barva).serieAktualni -= 2
+            ' The counter was at least 3, so after stepping back two it is 1 or more. With base
+            ' 10, a win at stake 30 on counter 4 adds 30 and sets the next stake to radaFib(2),
+            ' which is 10.
+            hra(barva).serieProfit += hra(barva).serieSazka ' ked to vyhre padlo ako treti za sebau, dal a pradvej poslednu a zopne vzdy sa uzsgiad je ze doraz na hranice padlu je vyhra odpocitaj2abovie v druhej prehre , i nstlujS hraciu sumi
+
+            'potom hracie sumi sa nastavi na hodnotu z uridka podla serieAkulana- DRHA JE KU TREIBA
+            hra(barva).serieSazka = radaFib(hra(barva).serieAktualni)
+
+        End If
+
+
+    End Sub
+
+    ''' <summary>
+    ''' The table is rebuilt before any read, so a change to hra(1)'s settings applies from the next
+    ''' call. With base 10 and ZakladniSerie 5, losses pay 10, 10, 20 and 30 and leave stake 50 on
+    ''' counter 5; losing that brings the total to -120 and restarts the series.
+    ''' </summary>
+    Public Sub prohra(ByVal barva As Byte)
+        'pripocitanie prehry
+        naplnRaduFib(1)
+
+        'serieAktualni's by mala byť vyssia prave o jedenkrat ako index listu, na zaciatku sa nastavi na max hodnotu
+        ' dojde k upravenu ak sa seriaAktualna zhoduje s indexom= snim aj porovna , v tomto pripade by znamenala zachod a zacatok
+        ' odznovu ale ak je serieaktualni>nez index sa nevykona <> uz vynuluj a zacni na zaciatku lebo tie nasledujuce hrazou suimy
+        'su nic
+        If hra(barva).serieAktualni < hra(barva).ZakladniSerie Then
+
+            'odpocitavanie jednotky serieaktualni, zvysenie a indexu aj hret ak je mensia ako statmx
+            'od toho ako je na tom s hraciou sumi, to odpocha a p[ocita z pomocneho listu
+            hra(barva).serieAktualni += 1
+
+
+            '-zapis, odpocitanie hraciej sumi pri odpocitani jednej from serieaktualni
+            hra(barva).serieProfit -= hra(barva).serieSazka
+            'ziapisat serieProfit a
+            hra(barva).celkemProfit -= hra(barva).serieSazka
+
+            ' pripocitat a ulozit suimu na naasledujuce obdobie , tento spovoduje ze lebo vyhrala pripocita sa vsetko delic suime dopokla
+            ' vycerpu vsetky prostrediesta a kedze si pouzivam funkciu ktora vytvori zoznam od 1 do listu na funkcni jak len 1, s vstupne hodnota
+            ' je to jedno lebo zo zoznamu sa opera iba posedny prvok
+            hra(barva).serieSazka = radaFib(hra(barva).serieAktualni)
+
+        Else
+            'posledna prehra zackaj od zaciatok vynuluj profti, a sazku nastav na rovnu ocakavanej prehre
+            If hra(barva).serieAktualni < 2 Then  '1 ktorá zavše zustáva
+                'vynuluj serieAktualni  lebo barva dojda posledny krat
+                hra(barva).serieAktualni = 1
+                hra(barva).serieProfit = 0    'zakladnaSazka
+                hra(barva).celkemProfit -= hra(barva).serieSazka   'zapiatst zakladna sazka, posledna prehra
+                ' Back on counter 1, the stake is radaFib(1), which is hra(1)'s rounded base
+                ' rather than this bet's zakladniSazka. The branch below does the same.
+                ' serieProfit is cleared, so this loss shows only in celkemProfit.
+                hra(barva).serieSazka = radaFib(hra(barva).serieAktualni)
+            Else
+                'posledna prehra zackaj od zaciatok vynuluj profti, a sazku nastav na rovnu ocakavanej prehre
+                'serieaktualni, zpis poslednej prehari celkemProfit,
+                hra(barva).serieAktualni = 1   'vynuluj serieAktualni pomocou ktorej sa nacitava aktualna uroven
+                hra(barva).serieProfit = 0 'nastav serieProfit na rovnu zakladnaSazka lebo posledna prehra bola ten isty a to ze 
+                hra(barva).celkemProfit -= hra(barva).serieSazka  'pripocitanu ku celkemProfit na posledna prehra
+                hra(barva).serieSazka = radaFib(hra(barva).serieAktualni)
+            End If
+        End If
+
+    End Sub
+
+
+    ''' <summary>
+    ''' vytvori pole do 1985 kedze navratova hodnota definovana podla listu ako taka moze mat len asi 36 alebo v rozsahu<s.c. tj o jedna viac -- od 0 >
+    ''' </summary>
+    ''' <param name="barva1">aby som pri pocua vobecnosti vedel ktorim sa postupne idem prave zaoberat teda tiez menit</param>
+    ''' <remarks>pri pocuate vyvinu list od 0 po 35, v pripade ze by nahodu mala barv1 id1-35 a zkladu seriu by bola 21</remarks>
+    Public Sub naplnRaduFib(ByVal barva1 As Byte)
+
+        'vytvor rudu ktorá bude obsahova vsetky celky a vysledki tzn. Vzorce
+        Dim i As Byte
+
+        'prvi prvok zoznamu (nikdy nepouzite teda nastavy sa na 0 
+        radaFib(0) = 0
+        ' Both callers pass 1, so every bet's table is built from hra(1)'s zakladniSazka and
+        ' ZakladniSerie. CInt rounds halves to the even whole number, so a base of 2.5 gives 2.
+        radaFib(1) = CInt(hra(barva1).zakladniSazka)  ' hracie sumi na zazitaku
+
+
+
+        ' A ZakladniSerie below 2 fills only entries 0 and 1. Entry n is the base times the nth
+        ' Fibonacci number, so Integer overflow comes at index 47 with base 1 and at index 42 with
+        ' base 10.
+        For i = 2 To hra(barva1).ZakladniSerie
+            radaFib(i) = radaFib(i - 1) + radaFib(i - 2)
+
+        Next
+
+    End Sub
+End Class

@@ -1,0 +1,246 @@
+''' <summary>
+''' Keeps the stake at the base while losing. A win after losses sets the next stake to what the
+''' series still lacks, and a win on counter 1 restarts the series.
+''' </summary>
+Public Class systemOscar : Inherits urciTah
+
+    Public Structure barva
+        '''<premenné pre jednotlive barvy>
+
+        ''' <summary>
+        ''' akutjálna sázka a naposled sázka v sérií ( jediná rozdielna výška)
+        ''' </summary>
+        ''' <remarks>nemenit nastaveniu</remarks>
+        Public serieSazka As Single
+
+        ''' <summary>
+        ''' celkovy profit za celu hru
+        ''' </summary>
+        ''' <remarks>nemenit nastaveniu</remarks>
+        Public celkemProfit As Single
+
+        ''' <summary>
+        ''' profit v sérií
+        ''' </summary>
+        ''' <remarks>nemenit nastaveniu</remarks>
+        Public serieProfit As Single
+
+        ''' <summary>
+        ''' zakladní sázka aj pri vyhre aj na zaciatku hry 
+        ''' </summary>
+        ''' <remarks>nicim sa nemania ale sa zasadzuju pred zaciatkom</remarks>
+        Public zakladniSazka As Single
+
+        ''' <summary>
+        ''' maximálna dlzka serie (s ktorou ratame) , nemali by sme robi serie dlhšie ako je zásob
+        ''' </summary>
+        ''' <remarks>nastavuje sa pred zaciatkom hry</remarks>
+        Public ZakladniSerie As Byte
+
+        ''' <summary>
+        ''' hodnota barvy a index na urcenie danej barvy v pomocnom poli
+        ''' </summary>
+        Public serieAktualni As Byte
+
+    End Structure
+
+    Public hra(6) As barva
+
+    ''' <summary>
+    ''' vynuluj vsetky jednotky len pre tento system
+    ''' </summary>
+    Public Sub vynulujSerieaktualni()
+
+        'vynuluj serieAktualni
+        hra(3).serieAktualni = 1
+        hra(2).serieAktualni = 1
+        hra(1).serieAktualni = 1
+        hra(0).serieAktualni = 1
+        hra(4).serieAktualni = 1
+        hra(5).serieAktualni = 1
+
+    End Sub
+
+    ''' <summary>
+    ''' naastavý všetkým hráča na začiatku výšku jeho okulovej sázki
+    ''' </summary>
+    Public Sub vynulujSerieSazka()
+        'vynuluj serieSazka
+        hra(3).serieSazka = hra(3).zakladniSazka
+        hra(2).serieSazka = hra(2).zakladniSazka
+        hra(1).serieSazka = hra(1).zakladniSazka
+        hra(0).serieSazka = hra(0).zakladniSazka
+        hra(4).serieSazka = hra(4).zakladniSazka
+        hra(5).serieSazka = hra(5).zakladniSazka
+
+    End Sub
+
+    ''' <summary>
+    ''' všetkým hráčom nastaví profip na  0
+    ''' </summary>
+    Public Sub vynulujCelkemProfit()
+        'vynuluj CelkemProfit
+        hra(3).celkemProfit = 0
+        hra(2).celkemProfit = 0
+        hra(1).celkemProfit = 0
+        hra(0).celkemProfit = 0
+        hra(4).celkemProfit = 0
+        hra(5).celkemProfit = 0
+    End Sub
+
+    ''' <summary>
+    ''' všetkým hráčom nastaví profip na  0
+    ''' </summary>
+    ''' <remarks>je sucast vynulujvis()</remarks>
+    Public Sub vynulujSerieProfit()
+        'vynuluj SerieProfit
+        hra(3).serieProfit = 0
+        hra(2).serieProfit = 0
+        hra(1).serieProfit = 0
+        hra(0).serieProfit = 0
+        hra(4).serieProfit = 0
+        hra(5).serieProfit = 0
+
+    End Sub
+
+    ''' <summary>
+    '''vola vsnluj1 vynulujseerieokr vunulisk
+    ''' </summary>
+    ''' <remarks>resetnite všetko, nuluje sa: serieAktualni, serieSazka, serieprifot, CelekemProfit</remarks>
+    Public Sub vynulujVse()
+        ' zakladniSazka must be set first, since vynulujSerieSazka copies it into the stake.
+        vynulujSerieaktualni()
+        vynulujSerieSazka()
+        vynulujCelkemProfit()
+        vynulujSerieProfit()
+
+    End Sub
+
+    ''' <summary>
+    ''' Settles all six bets. All lose on zero; otherwise each pair gets one win and one loss.
+    ''' </summary>
+    Public Sub vypoctiTah()
+        Const JE As Boolean = True
+        'vynulovanie vsetkeho vyjma hracej suimy (vyhra, pri prehre)
+        If (jeNula()) Then
+            prohra(1)
+            prohra(0)
+            prohra(3)
+            prohra(2)
+            prohra(4)
+            prohra(5)
+        Else
+            Select Case jeCerna()
+                Case Not JE
+                    prohra(1)
+                    vyhra(0)
+                Case JE
+                    vyhra(1)
+                    prohra(0)
+            End Select
+            'cerna
+            Select Case jeSude()
+                Case Not JE
+                    prohra(3)
+                    vyhra(2)
+                Case JE
+                    vyhra(3)
+                    prohra(2)
+            End Select
+            'liche
+
+            '1-18
+            Select Case jeNizka()
+                Case Not JE
+                    prohra(4)
+                    vyhra(5)
+                Case JE
+                    vyhra(4)
+                    prohra(5)
+            End Select
+            '19-36
+        End If
+    End Sub
+
+    Public Sub vyhra(ByVal barva As Byte)
+        'pripocitanie vyhry
+        hra(barva).celkemProfit += hra(barva).serieSazka
+
+        'odpocitavanie jednotky serieAktuali a ak je už 0 vynulovanie profit serie  nastavenie hracej sumi pre hráča  atd
+        If hra(barva).serieAktualni > 1 Then
+
+            'vynuluj serieAktualni pomocou ktorej sa nacitava aktualna uroven
+            hra(barva).serieAktualni = 1
+            ' The counter goes above 1 only in the loss branch below, which also sets the stake to
+            ' the base, so this adds one base to serieProfit.
+            hra(barva).serieProfit += hra(barva).serieSazka
+
+            'vynuluj SerieProfit a hrazou suimu nastav na rvotne tj zakladnu
+            If hra(barva).serieProfit = 0 Then
+                ' This is an exact comparison of a Single. It is true when the win covers the
+                ' whole deficit, as with one loss of 10 followed by a win of 10.
+                hra(barva).serieSazka = hra(barva).zakladniSazka
+
+            Else
+
+                ' With base 10, three losses leave serieProfit at -30 on counter 4. A win makes it
+                ' -20 and the next stake 20.
+                hra(barva).serieSazka = -hra(barva).serieProfit
+            End If
+
+
+        Else
+            'serieAktualni's by mala byť vyssia prave o jedenkrat ako index listu, na zaciatku sa nastavi na max hodnotu
+            ' dojde k upravenu ak sa seriaAktualna zhoduje s indexom= snim aj porovna , v tomto pripade by znamenala zachod a zacatok
+            ' odznovu ale ak je serieaktualni>nez index sa nevykona <> uz vynuluj a zacni na zaciatku lebo tie nasledujuce hrazou suimy
+            'su nic
+            hra(barva).serieAktualni = 1
+            ' Counter 1 means no loss since the last reset, so the series ends here and
+            ' serieProfit is dropped without being checked.
+            hra(barva).serieProfit = 0    'zakladnaSazka
+            hra(barva).serieSazka = hra(barva).zakladniSazka
+
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' A loss never raises the stake. It only deepens serieProfit and counts up to ZakladniSerie,
+    ''' where the series is dropped and the stake returns to the base.
+    ''' </summary>
+    Public Sub prohra(ByVal barva As Byte)
+        'pripocitanie prehry
+        'serieAktualni's by mala byť vyssia prave o jedenkrat ako index listu, na zaciatku sa nastavi na max hodnotu
+        ' dojde k upravenu ak sa seriaAktualna zhoduje s indexom= snim aj porovna , v tomto pripade by znamenala zachod a zacatok
+        ' odznovu ale ak je serieaktualni>nez index sa nevykona <> uz vynuluj a zacni na zaciatku lebo tie nasledujuce hrazou suimy
+        'su nic
+        If hra(barva).serieAktualni < hra(barva).ZakladniSerie Then
+
+
+            'ziapisat serieProfit a
+            hra(barva).serieProfit -= hra(barva).serieSazka
+            hra(barva).celkemProfit -= hra(barva).serieSazka
+            ' pripocitat a ulozit suimu na naasledujuce obdobie
+            hra(barva).serieSazka = hra(barva).zakladniSazka
+
+            'odpocitavanie jednotky serieaktualni, zvysenie a indexu aj hret ak je mensia ako statmx
+            'od toho ako je na tom s hraciou sumi, to odpocha a p[ocita z pomocneho listu
+            hra(barva).serieAktualni = hra(barva).serieAktualni + 1
+
+        Else
+            '- zaber prie posledna prehra = vynuluj a narana od zaciatku all zaber teoreticky p0rofit
+            hra(barva).serieAktualni = 1
+            'zapis do prehraniche sumi
+            hra(barva).celkemProfit -= hra(barva).serieSazka ' uz by mala by naranana suma prehrach sérii
+
+            ' Cleared, not charged, so this last loss shows only in celkemProfit.
+            hra(barva).serieProfit = 0  'nastav profit na prveu prehr, lebo keby som to nakstenial pred zacatkmo viakou mohlo nastat na druh prehru ze naudje vrhatil
+
+            'nastav hraciu sumi rovnu zakladnej
+            hra(barva).serieSazka = hra(barva).zakladniSazka
+
+        End If
+    End Sub
+
+
+End Class

@@ -1,0 +1,251 @@
+''' <summary>
+''' Panel for six big-Martingale games, one per even-money bet in systemRulety.hra: 0 red, 1 black,
+''' 2 odd, 3 even, 4 low (1-18), 5 high (19-36).
+''' </summary>
+Public Class velkyMartingale
+    ' KOMUNIKACE S DÓMU
+    Public systemRulety As New systemVelkyMartingale
+    Public ReadOnly Property KolikSerieHrat
+        Get
+            ' The control limits the series length to 2-30, so it always fits in a Byte.
+            Return CByte(NumericUpDown_kolik_serii.Value)
+        End Get
+    End Property
+    Public ReadOnly Property prvniSazka
+        Get
+            ' The control limits the first stake to whole values from 1 to 9999.
+            Return CInt(NumericUpDown_prvni_sazka.Value)
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Vybere typ sázení.
+    ''' </summary>
+    ''' <param name="pozadi">Obrázek pozadí</param>
+    ''' <param name="textCesky">Barva.</param>
+    ''' <param name="textAnglicky">Barva.</param>
+    Public Sub vyberTypuSazeni(ByVal pozadi As System.Drawing.Image, ByVal textCesky As String, ByVal textAnglicky As String)
+        Me.BackgroundImage = pozadi
+
+        ' 1 selects Czech and 2 English. Any other value leaves the label text unchanged.
+        Select Case deklarace.vybranyJazyk
+
+
+            Case 2
+                LabelTypSazeni.Text = textAnglicky
+            Case 1
+                LabelTypSazeni.Text = textCesky
+        End Select
+    End Sub
+    ''' <summary>
+    ''' CheckedChanged also fires when a button loses its check, so this runs for the button being
+    ''' left as well as for the one being chosen.
+    ''' </summary>
+    Private Sub RadioButton_suda_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton_suda.CheckedChanged
+        vyberTypuSazeni(My.Resources.barvafialova, My.Resources.jCesky.Suda, My.Resources.jAnglicky.Suda)
+        vyplnFormular(systemRulety.hra(3).serieAktualni, systemRulety.hra(3).serieProfit, systemRulety.hra(3).celkemProfit, systemRulety.hra(3).serieSazka)
+    End Sub
+
+    Private Sub RadioButton_cerna_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton_cerna.CheckedChanged
+        vyberTypuSazeni(My.Resources.barvacerna, My.Resources.jCesky.Cerna, My.Resources.jAnglicky.Cerna)
+        vyplnFormular(systemRulety.hra(1).serieAktualni, systemRulety.hra(1).serieProfit, systemRulety.hra(1).celkemProfit, systemRulety.hra(1).serieSazka)
+    End Sub
+
+    Private Sub RadioButton_cervena_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton_cervena.CheckedChanged
+        vyberTypuSazeni(My.Resources.barvacervena, My.Resources.jCesky.Cervena, My.Resources.jAnglicky.Cervena)
+        vyplnFormular(systemRulety.hra(0).serieAktualni, systemRulety.hra(0).serieProfit, systemRulety.hra(0).celkemProfit, systemRulety.hra(0).serieSazka)
+    End Sub
+
+    Private Sub RadioButton_licha_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton_licha.CheckedChanged
+        vyberTypuSazeni(My.Resources.barvamodra, My.Resources.jCesky.Licha, My.Resources.jAnglicky.Licha)
+        vyplnFormular(systemRulety.hra(2).serieAktualni, systemRulety.hra(2).serieProfit, systemRulety.hra(2).celkemProfit, systemRulety.hra(2).serieSazka)
+    End Sub
+
+    Private Sub RadioButton_nizka_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton_nizka.CheckedChanged
+        vyberTypuSazeni(My.Resources.barvaoraznzova, "1-18", "1-18")
+        vyplnFormular(systemRulety.hra(4).serieAktualni, systemRulety.hra(4).serieProfit, systemRulety.hra(4).celkemProfit, systemRulety.hra(4).serieSazka)
+    End Sub
+
+    Private Sub RadioButton_vysoka_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton_vysoka.CheckedChanged
+        vyberTypuSazeni(My.Resources.barvazelena, "19-36", "19-36")
+        vyplnFormular(systemRulety.hra(5).serieAktualni, systemRulety.hra(5).serieProfit, systemRulety.hra(5).celkemProfit, systemRulety.hra(5).serieSazka)
+    End Sub
+
+    Private Sub martingale_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' All six games get the configured stake and length before black is checked, so the first
+        ' display already uses them.
+        systemRulety.hra(3).zakladniSazka = prvniSazka
+        systemRulety.hra(3).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(2).zakladniSazka = prvniSazka
+        systemRulety.hra(2).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(1).zakladniSazka = prvniSazka
+        systemRulety.hra(1).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(0).zakladniSazka = prvniSazka
+        systemRulety.hra(0).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(4).zakladniSazka = prvniSazka
+        systemRulety.hra(4).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(5).zakladniSazka = prvniSazka
+        systemRulety.hra(5).ZakladniSerie = KolikSerieHrat
+        ' Checking black raises its CheckedChanged, which sets the background and fills the
+        ' labels.
+        RadioButton_cerna.Checked = True
+    End Sub
+
+    Public Sub start()
+
+        ' The drawn number is passed in and the calculation runs before any labels are refilled.
+        systemRulety.tah = deklarace._cRuleta.vylosovaneCislo
+        systemRulety.vypoctiTah()
+
+        ' Only the checked bet is displayed. The indices must match those in the radio button
+        ' handlers.
+        If RadioButton_suda.Checked = True Then vyplnFormular(systemRulety.hra(3).serieAktualni, systemRulety.hra(3).serieProfit, systemRulety.hra(3).celkemProfit, systemRulety.hra(3).serieSazka)
+        If RadioButton_licha.Checked = True Then vyplnFormular(systemRulety.hra(2).serieAktualni, systemRulety.hra(2).serieProfit, systemRulety.hra(2).celkemProfit, systemRulety.hra(2).serieSazka)
+        If RadioButton_cerna.Checked = True Then vyplnFormular(systemRulety.hra(1).serieAktualni, systemRulety.hra(1).serieProfit, systemRulety.hra(1).celkemProfit, systemRulety.hra(1).serieSazka)
+        If RadioButton_cervena.Checked = True Then vyplnFormular(systemRulety.hra(0).serieAktualni, systemRulety.hra(0).serieProfit, systemRulety.hra(0).celkemProfit, systemRulety.hra(0).serieSazka)
+        If RadioButton_nizka.Checked = True Then vyplnFormular(systemRulety.hra(4).serieAktualni, systemRulety.hra(4).serieProfit, systemRulety.hra(4).celkemProfit, systemRulety.hra(4).serieSazka)
+        If RadioButton_vysoka.Checked = True Then vyplnFormular(systemRulety.hra(5).serieAktualni, systemRulety.hra(5).serieProfit, systemRulety.hra(5).celkemProfit, systemRulety.hra(5).serieSazka)
+    End Sub
+
+    Private Sub vyplnFormular(ByVal serieaktualni As Byte, ByVal serieProfit As Single, ByVal celkemProfit As Single, ByVal serieSazka As Single)
+        ' Serie
+        LabelSerie.Text = CStr(serieaktualni)
+
+        ' Profit v serii
+        If serieProfit = 0 Then
+            LabelSerieProfit.Text = "0"
+        Else
+            ' Decimals are rounded away and the space is a literal in the pattern. For example,
+            ' -1150 gives "-1 150".
+            LabelSerieProfit.Text = Format(serieProfit, "# ###")
+        End If
+        ' Celkový profit.
+        If celkemProfit = 0 Then
+            LabelCelkovyProfit.Text = "0"
+        Else
+            LabelCelkovyProfit.Text = Format(celkemProfit, "# ###")
+        End If
+        ' Jak vysoko se vsazují.
+        LabelVsaditKolik.Text = Format(serieSazka, "# ###")
+
+    End Sub
+    Private Sub vymazCislaNaFormulari()
+        ' Checking an already checked button raises no event. Clearing it first forces the handler
+        ' to refill the labels with the reset values.
+        If RadioButton_cerna.Checked = True Then
+            RadioButton_cerna.Checked = False
+            RadioButton_cerna.Checked = True
+        Else
+            ' Checking black raises its handler, so the display always returns to black after a
+            ' reset.
+            RadioButton_cerna.Checked = True
+        End If
+    End Sub
+    ''' <summary>
+    ''' A new series length restarts every game. The length is stored in all six games first, then
+    ''' all are reset and the display is refreshed.
+    ''' </summary>
+    Private Sub NumericUpDown_kolik_serii_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_kolik_serii.ValueChanged
+        systemRulety.hra(3).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(2).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(1).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(0).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(4).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(5).ZakladniSerie = KolikSerieHrat
+        systemRulety.vynulujVse()
+        vymazCislaNaFormulari()
+    End Sub
+    ''' <summary>
+    ''' A new first stake restarts every game in the same order: store in all six, reset, then
+    ''' refresh.
+    ''' </summary>
+    Private Sub NumericUpDown_prvni_sazka_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_prvni_sazka.ValueChanged
+        systemRulety.hra(3).zakladniSazka = prvniSazka
+        systemRulety.hra(2).zakladniSazka = prvniSazka
+        systemRulety.hra(1).zakladniSazka = prvniSazka
+        systemRulety.hra(0).zakladniSazka = prvniSazka
+        systemRulety.hra(4).zakladniSazka = prvniSazka
+        systemRulety.hra(5).zakladniSazka = prvniSazka
+        systemRulety.vynulujVse()
+        vymazCislaNaFormulari()
+    End Sub
+
+
+
+#Region "context menu"
+    Private Sub ČernáToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ČernáToolStripMenuItem.Click
+        RadioButton_cerna.Checked = True
+    End Sub
+
+    Private Sub ČervenáToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ČervenáToolStripMenuItem.Click
+        RadioButton_cervena.Checked = True
+    End Sub
+
+    Private Sub LicháToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LicháToolStripMenuItem.Click
+        RadioButton_licha.Checked = True
+    End Sub
+
+    Private Sub SudáToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SudáToolStripMenuItem.Click
+        RadioButton_suda.Checked = True
+    End Sub
+
+    Private Sub NízkáToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NízkáToolStripMenuItem.Click
+        RadioButton_nizka.Checked = True
+    End Sub
+
+    Private Sub VysokáToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VysokáToolStripMenuItem.Click
+        RadioButton_vysoka.Checked = True
+    End Sub
+    ''' <summary>
+    ''' Manual reset of all six games, followed by the same refresh as after a setting change.
+    ''' </summary>
+    Private Sub VynulujToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VynulujToolStripMenuItem.Click
+        systemRulety.vynulujVse()
+        vymazCislaNaFormulari()
+    End Sub
+#End Region
+
+    Public Sub zmenJazyk(ByVal jakyJazyk As Byte)
+
+        ' 1 is Czech and 2 is English. The 1-18 and 19-36 captions read the same in both languages
+        ' and are not set here.
+        Select Case jakyJazyk
+            Case 1
+                Label5.Text = My.Resources.jCesky.CelkovyZisk
+                RadioButton_cerna.Text = My.Resources.jCesky.Cerna
+                RadioButton_cervena.Text = My.Resources.jCesky.Cervena
+                RadioButton_licha.Text = My.Resources.jCesky.Licha
+                RadioButton_suda.Text = My.Resources.jCesky.Suda
+
+                ČernáToolStripMenuItem.Text = My.Resources.jCesky.Cerna
+                ČervenáToolStripMenuItem.Text = My.Resources.jCesky.Cervena
+                LicháToolStripMenuItem.Text = My.Resources.jCesky.Licha
+                SudáToolStripMenuItem.Text = My.Resources.jCesky.Suda
+                VynulujToolStripMenuItem.Text = My.Resources.jCesky.Vymaž
+
+                Label1.Text = My.Resources.jCesky.HranaSerie
+                Label3.Text = My.Resources.jCesky.ProfitVSerii
+
+
+                Label8.Text = My.Resources.jCesky.PrvniSazka
+                Label7.Text = My.Resources.jCesky.KolikSerii
+
+            Case 2
+                Label5.Text = My.Resources.jAnglicky.CelkovyZisk
+                RadioButton_cerna.Text = My.Resources.jAnglicky.Cerna
+                RadioButton_cervena.Text = My.Resources.jAnglicky.Cervena
+                RadioButton_licha.Text = My.Resources.jAnglicky.Licha
+                RadioButton_suda.Text = My.Resources.jAnglicky.Suda
+
+                ČernáToolStripMenuItem.Text = My.Resources.jAnglicky.Cerna
+                ČervenáToolStripMenuItem.Text = My.Resources.jAnglicky.Cervena
+                LicháToolStripMenuItem.Text = My.Resources.jAnglicky.Licha
+                SudáToolStripMenuItem.Text = My.Resources.jAnglicky.Suda
+                VynulujToolStripMenuItem.Text = My.Resources.jAnglicky.Vymaž
+                Label1.Text = My.Resources.jAnglicky.HranaSerie
+                Label3.Text = My.Resources.jAnglicky.ProfitVSerii
+                Label8.Text = My.Resources.jAnglicky.PrvniSazka
+                Label7.Text = My.Resources.jAnglicky.KolikSerii
+        End Select
+    End Sub
+End Class
