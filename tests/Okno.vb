@@ -1,3 +1,5 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' The main window as the program shows it, shared by the tests. The last start is set to today
 ''' first, so the window's update check does not run.
