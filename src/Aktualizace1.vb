@@ -99,7 +99,7 @@ Public Class Aktualizace1
         Try
             ' DownloadFile does not overwrite an existing file, so any leftover copy is removed
             ' first. A failure here, such as no file to delete, is ignored.
-            My.Computer.FileSystem.DeleteFile(m_souborSVerzi, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+            My.Computer.FileSystem.DeleteFile(m_souborSVerzi)
         Catch ex As Exception
 
         End Try
@@ -125,7 +125,7 @@ Public Class Aktualizace1
                 m_aktualizaceJe = True
             End If
 
-            My.Computer.FileSystem.DeleteFile(m_souborSVerzi, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+            My.Computer.FileSystem.DeleteFile(m_souborSVerzi)
 
         Catch ex As Exception
             ' Whichever button is chosen, End stops the application, so this method never returns

@@ -19,6 +19,26 @@ Public Class FormHlavni
 
         FlowLayoutPanel1.Controls.Add(_cRuleta)
         FlowLayoutPanel1.Controls.Add(_cPrispejte)
+        zkontrolujAktualizaci()
+    End Sub
+
+    ''' <summary>
+    ''' Once a day, compares this program's version with the version file at My.Settings.AdresaVerze
+    ''' and tells the user of a new one. A failed check ends the program (Aktualizace1).
+    ''' </summary>
+    Friend Sub zkontrolujAktualizaci()
+        Dim aktualizace As New Aktualizace1
+        If aktualizace.posledniSpusteni < Today Then
+            Dim verze As Version = Reflection.Assembly.GetExecutingAssembly().GetName().Version
+            aktualizace.VerzeJakaMaByt = verze.Major & "." & verze.Minor.ToString("00")
+            aktualizace.SouborSVerzi = IO.Path.Combine(IO.Path.GetTempPath(), "ruleta-verze.txt")
+            aktualizace.souborNaWWW = My.Settings.AdresaVerze
+            aktualizace.zjistiAktualizaci()
+            If aktualizace.aktualizaceJe Then
+                MsgBox("Je k dispozici nová verze " & aktualizace.verzeJakaJeAktualni, MsgBoxStyle.Information, "Aktualizace")
+            End If
+        End If
+        aktualizace.PosledniSPusteniDnesniDatum()
     End Sub
 
     ''' <summary>

@@ -65,6 +65,15 @@ Namespace My
                 Me("PosledniSpusteni") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8000/verze.txt")>  _
+        Public ReadOnly Property AdresaVerze() As String
+            Get
+                Return CType(Me("AdresaVerze"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
