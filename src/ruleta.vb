@@ -294,10 +294,9 @@ Public Class ruleta
                 If IsNumeric(StahnutyText.Substring(i, 1)) Then ''' Jestliže je znak číslo
                     CtuciSe += StahnutyText.Substring(i, 1) ''' Přidá se k čtenému
                 Else ''' Jestliže je znak text
-                    ' An empty run, such as between two separators in a row, converts to 0 and is
-                    ' skipped here. The same test also drops a real 0, and anything 37 or above.
-                    ' For example, "12;0;5;" imports 12 and 5.
-                    If CInt(CtuciSe) < 37 And CInt(CtuciSe) <> 0 Then
+                    ' An empty run, such as between two separators in a row, is skipped here, and
+                    ' so is anything 37 or above. For example, "12;;0;5;" imports 12, 0 and 5.
+                    If CtuciSe <> "" AndAlso CInt(CtuciSe) < 37 Then
                         ' Each imported number goes through prirad_tah just like a button click.
                         ' It is appended to the existing history and starts the active strategies
                         ' once per number.

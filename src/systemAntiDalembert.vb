@@ -95,19 +95,19 @@ Public Class systemAntiDalembert
             End If
 
             Dim _blnZjistiJeSude As Boolean = jeSude()
-            If _blnZjistiJeSude = False Then
+            If _blnZjistiJeSude = _blnNecoJeBuze Then
                 vyhra(CInt(barvaSuda))
                 prohra(CInt(barvaLicha))
-            ElseIf _blnZjistiJeSude = _blnNecoJeBuze Then
+            Else
                 prohra(CInt(barvaSuda))
                 vyhra(CInt(barvaLicha))
             End If
 
             Dim _blnZjistiJeNizka As Boolean = jeNizka()
-            If _blnZjistiJeNizka = False Then
+            If _blnZjistiJeNizka = _blnNecoJeBuze Then
                 vyhra(CInt(barvaNizka))
                 prohra(CInt(barvaVysoka))
-            ElseIf _blnZjistiJeNizka = _blnNecoJeBuze Then
+            Else
                 prohra(CInt(barvaNizka))
                 vyhra(CInt(barvaVysoka))
             End If

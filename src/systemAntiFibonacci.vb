@@ -92,19 +92,19 @@ Public Class systemAntiFibonacci
             End If
 
             Dim _blnZjistiJeSude As Boolean = jeSude()
-            If _blnZjistiJeSude = False Then
+            If _blnZjistiJeSude = _blnNecoJeBuzeTrue Then
                 vyhra(CInt(barvaSuda))
                 prohra(CInt(barvaLicha))
-            ElseIf _blnZjistiJeSude = _blnNecoJeBuzeTrue Then
+            Else
                 prohra(CInt(barvaSuda))
                 vyhra(CInt(barvaLicha))
             End If
 
             Dim _blnZjistiJeNizka As Boolean = jeNizka()
-            If _blnZjistiJeNizka = False Then
+            If _blnZjistiJeNizka = _blnNecoJeBuzeTrue Then
                 vyhra(CInt(barvaNizka))
                 prohra(CInt(barvaVysoka))
-            ElseIf _blnZjistiJeNizka = _blnNecoJeBuzeTrue Then
+            Else
                 prohra(CInt(barvaNizka))
                 vyhra(CInt(barvaVysoka))
             End If

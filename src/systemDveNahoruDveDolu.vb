@@ -239,7 +239,7 @@ Public Class systemDveNahoruDveDolu : Inherits urciTah
                 hra(barva).serieAktualni = hra(barva).serieAktualni - 1
 
                 'zapis do listu serieProfit hraciej sumi
-                hra(barva).serieProfit -= hra(barva).serieSazka
+                hra(barva).serieProfit += hra(barva).serieSazka
                 'ak je to jedna z poslednych, co plno vyhral , urobi aby to jedno clovek nemoh ceim iným nahradi
                 hra(barva).serieSazka -= hra(barva).zakladniSazka
             End If
