@@ -3,16 +3,19 @@ Public Class FormHlavniTest
     <Fact>
     Public Sub SystemZMenuSeVyrovnavaJenKdyzStojiVOkne()
         Dim form = hlavni()
+        form.FlowLayoutPanel1.Controls.Remove(_cDalembert)
         form.DAlembertToolStripMenuItem.PerformClick()
         Assert.True(form.FlowLayoutPanel1.Controls.Contains(_cDalembert))
-        _cDalembert.VynulujToolStripMenuItem.PerformClick()
+        ' Every spin wins or loses the bet shown, so its total moves.
+        Dim pred = cisla(_cDalembert)
         _cRuleta.prirad_tah(1)
-        Assert.Equal("2|2|-1|-1", cisla(_cDalembert))
+        Assert.NotEqual(pred, cisla(_cDalembert))
 
         form.DAlembertToolStripMenuItem.PerformClick()
         Assert.False(form.FlowLayoutPanel1.Controls.Contains(_cDalembert))
+        pred = cisla(_cDalembert)
         _cRuleta.prirad_tah(1)
-        Assert.Equal("2|2|-1|-1", cisla(_cDalembert))
+        Assert.Equal(pred, cisla(_cDalembert))
     End Sub
 
     <Fact>

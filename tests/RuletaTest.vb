@@ -2,17 +2,14 @@ Public Class RuletaTest
 
     <Fact>
     Public Sub CisloSeZapiseAMartingaleSeVyrovna()
-        Dim form = hlavni()
-        form.FlowLayoutPanel1.Controls.Add(_cMartingale)
-        Try
-            _cMartingale.VynulujToolStripMenuItem.PerformClick()
-            _cRuleta.Button_cislo_1.PerformClick()
-            Assert.Equal(CByte(1), _cRuleta.listbox_jakeCisloPadlo.Items(_cRuleta.listbox_jakeCisloPadlo.Items.Count - 1))
-            ' 1 is red, so the black bet shown loses its stake of 1 and doubles it.
-            Assert.Equal("2|2|-1|-1", cisla(_cMartingale))
-        Finally
-            form.FlowLayoutPanel1.Controls.Remove(_cMartingale)
-        End Try
+        pripravPanel(_cMartingale, 10, 4)
+        _cRuleta.Button_cislo_1.PerformClick()
+        _cRuleta.Button_cislo_3.PerformClick()
+        _cRuleta.Button_cislo_2.PerformClick()
+        Dim seznam = _cRuleta.listbox_jakeCisloPadlo.Items
+        Assert.Equal("1;3;2", seznam(seznam.Count - 3) & ";" & seznam(seznam.Count - 2) & ";" & seznam(seznam.Count - 1))
+        ' Black loses 10 and 20, then wins 40: the series is paid off with one stake to spare.
+        Assert.Equal("1|10|0|10", cisla(_cMartingale))
     End Sub
 
     <Fact>
