@@ -32,7 +32,8 @@ Module Okno
     ''' Spaces are dropped, since "# ###" groups digits and Mono puts one after the minus sign.
     ''' </summary>
     Function cisla(ByVal panel As Control) As String
-        Return String.Join("|", panel.Controls.Find("LabelSerie", True)(0).Text.Replace(" ", ""), panel.Controls.Find("LabelVsaditKolik", True)(0).Text.Replace(" ", ""), panel.Controls.Find("LabelSerieProfit", True)(0).Text.Replace(" ", ""), panel.Controls.Find("LabelCelkovyProfit", True)(0).Text.Replace(" ", ""))
+        Dim popisky() As String = {"LabelSerie", "LabelVsaditKolik", "LabelSerieProfit", "LabelCelkovyProfit"}
+        Return String.Join("|", popisky.Select(Function(popisek) panel.Controls.Find(popisek, True)(0).Text.Replace(" ", "")))
     End Function
 
     ''' <summary>

@@ -2,13 +2,13 @@ Public Class SystemyTest
 
     <Fact>
     Public Sub AntiSystemyPlatiSazkuKteraVyhrala()
-        Dim cisla() As Byte = {2, 3, 20, 0}
+        Dim tahy() As Byte = {2, 3, 20, 0}
         Dim vyhry() As String = {"-+-++-", "+-+-+-", "-+-+-+", "------"}
-        For i = 0 To cisla.Length - 1
+        For i = 0 To tahy.Length - 1
             pripravPanel(_cAntiMantingale, 10, 4)
             pripravPanel(_cAntiDalembert, 10, 4)
             pripravPanel(_cAntiFibonacci, 10, 4)
-            _cRuleta.prirad_tah(cisla(i))
+            _cRuleta.prirad_tah(tahy(i))
             Assert.Equal(vyhry(i), vyhrane(_cAntiMantingale.systemRulety))
             Assert.Equal(vyhry(i), vyhrane(_cAntiDalembert.systemRulety))
             Assert.Equal(vyhry(i), vyhrane(_cAntiFibonacci.systemRulety))
