@@ -7,9 +7,10 @@ Public Class systemAntiFibonacci
 
     Public hra(6) As barva
     ''' <summary>
-    ''' Filled only up to index ZakladniSerie, at most 255, so the upper slots stay unused.
+    ''' Filled only up to index ZakladniSerie, at most 255, so the upper slots stay unused. Double
+    ''' holds the terms of a long series that Integer could not.
     ''' </summary>
-    Private radaFib(1000) As Integer
+    Private radaFib(1000) As Double
 
     Public Structure barva
         Dim serieSazka As Single
@@ -113,7 +114,7 @@ Public Class systemAntiFibonacci
 
     Public Sub vyhra(ByVal barva As Byte)
         hra(barva).celkemProfit += hra(barva).serieSazka
-        naplnRaduFib(1)
+        naplnRaduFib(barva)
         ' Below step 3 a two-step drop would reach index 0 with stake 0, or underflow the Byte, so
         ' the series restarts instead. Example with base 10: at step 5 with stake 50, a win adds
         ' 50 and leaves step 3 with stake 20.
@@ -129,7 +130,7 @@ Public Class systemAntiFibonacci
     End Sub
 
     Public Sub prohra(ByVal barva As Byte)
-        naplnRaduFib(1)
+        naplnRaduFib(barva)
         ' The loss is booked before the next term is taken. Example with base 10: from step 1 with
         ' stake 10, two losses give stake 10 at step 2, then 20 at step 3.
         If hra(barva).serieAktualni < hra(barva).ZakladniSerie Then
@@ -151,7 +152,8 @@ Public Class systemAntiFibonacci
     End Sub
 
     ''' <summary>
-    ''' Always called with 1, so every bet's stakes come from hra(1)'s base stake and series length.
+    ''' Called with the bet being settled, so each bet's stakes come from its own base stake and
+    ''' series length.
     ''' CInt rounds a fractional base half to even, so 2.5 becomes 2. Example with base 10 and
     ''' ZakladniSerie 5: 0, 10, 10, 20, 30, 50. With ZakladniSerie below 2 only indices 0 and 1 are
     ''' set.

@@ -49,9 +49,9 @@ Public Class systemFibonacci : Inherits urciTah
 
     ''' <summary>
     ''' With base 10 the table reads 0, 10, 10, 20, 30, 50, 80 for indexes 0 to 6. Entries are whole
-    ''' numbers.
+    ''' numbers, held as Double so that a long series does not overflow.
     ''' </summary>
-    Private radaFib(1000) As Integer
+    Private radaFib(1000) As Double
 
 
     ''' <summary>
@@ -184,7 +184,7 @@ Public Class systemFibonacci : Inherits urciTah
         'preto sa prepisuje vzdy kazdy krat ked sa vyolala metoda, lebo hracie sumi mozu byt iné  podla toho ci je to prvá prehra , druha, tretia atd
         ' a ma dlzku ZAKaldnośerie+! z toho dovdo ze prva cina je 0 ktora sa nikdy nepouzije lebo pri poslednej prehre sa vzdy vynluje
         'aj ked aj tato myslienka nie je presna (mal som rad len za deku dat 0 lebo prvý list sa nebude pouzivat aj ked uvedna posledna suiam
-        naplnRaduFib(1)
+        naplnRaduFib(barva)
 
         'odpocitavanie jednotky serieaktualni
 
@@ -214,13 +214,13 @@ Public Class systemFibonacci : Inherits urciTah
     End Sub
 
     ''' <summary>
-    ''' The table is rebuilt before any read, so a change to hra(1)'s settings applies from the next
+    ''' The table is rebuilt before any read, so a change to the bet's settings applies from the next
     ''' call. With base 10 and ZakladniSerie 5, losses pay 10, 10, 20 and 30 and leave stake 50 on
     ''' counter 5; losing that brings the total to -120 and restarts the series.
     ''' </summary>
     Public Sub prohra(ByVal barva As Byte)
         'pripocitanie prehry
-        naplnRaduFib(1)
+        naplnRaduFib(barva)
 
         'serieAktualni's by mala byť vyssia prave o jedenkrat ako index listu, na zaciatku sa nastavi na max hodnotu
         ' dojde k upravenu ak sa seriaAktualna zhoduje s indexom= snim aj porovna , v tomto pripade by znamenala zachod a zacatok
@@ -250,8 +250,8 @@ Public Class systemFibonacci : Inherits urciTah
                 hra(barva).serieAktualni = 1
                 hra(barva).serieProfit = 0    'zakladnaSazka
                 hra(barva).celkemProfit -= hra(barva).serieSazka   'zapiatst zakladna sazka, posledna prehra
-                ' Back on counter 1, the stake is radaFib(1), which is hra(1)'s rounded base
-                ' rather than this bet's zakladniSazka. The branch below does the same.
+                ' Back on counter 1, the stake is radaFib(1), this bet's rounded base. The
+                ' branch below does the same.
                 ' serieProfit is cleared, so this loss shows only in celkemProfit.
                 hra(barva).serieSazka = radaFib(hra(barva).serieAktualni)
             Else
@@ -279,15 +279,14 @@ Public Class systemFibonacci : Inherits urciTah
 
         'prvi prvok zoznamu (nikdy nepouzite teda nastavy sa na 0 
         radaFib(0) = 0
-        ' Both callers pass 1, so every bet's table is built from hra(1)'s zakladniSazka and
-        ' ZakladniSerie. CInt rounds halves to the even whole number, so a base of 2.5 gives 2.
+        ' Both callers pass the bet they settle, so its table is built from its own zakladniSazka
+        ' and ZakladniSerie. CInt rounds halves to the even whole number, so a base of 2.5 gives 2.
         radaFib(1) = CInt(hra(barva1).zakladniSazka)  ' hracie sumi na zazitaku
 
 
 
         ' A ZakladniSerie below 2 fills only entries 0 and 1. Entry n is the base times the nth
-        ' Fibonacci number, so Integer overflow comes at index 47 with base 1 and at index 42 with
-        ' base 10.
+        ' Fibonacci number, which can pass Integer's range (index 28 with base 9999).
         For i = 2 To hra(barva1).ZakladniSerie
             radaFib(i) = radaFib(i - 1) + radaFib(i - 2)
 
