@@ -296,8 +296,10 @@ Public Class systemDveNahoruDveDolu : Inherits urciTah
             ' At the cap the stake goes back to the base whatever the flags say, yet dolu still
             ' toggles, so the pairing of losses carries across the restart. This loss reaches
             ' celkemProfit only, and serieProfit is cleared only when the loss completes a pair.
+            ' Like any loss, it ends a pending win.
             hra(barva).serieSazka = hra(barva).zakladniSazka
             hra(barva).serieAktualni = 1
+            hra(barva).nahoru = False
 
 
             'vypocitaj čo sa urobi ak je v serií poslädná prehra   a dolu
