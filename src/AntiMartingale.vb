@@ -124,8 +124,8 @@ Public Class antiMartingale
     End Sub
 
     ''' <summary>
-    ''' "# ###" puts a literal space between thousands and drops decimals, so -1150 becomes "-1 150"
-    ''' and 10000 becomes "10 000". It produces no digits for zero, so zero is written as "0"
+    ''' "#,###" with tisiceMezerou puts a space between thousands and drops decimals, so -1150
+    ''' becomes "-1 150" and 1279872 becomes "1 279 872". It produces no digits for zero, so zero is written as "0"
     ''' explicitly.
     ''' </summary>
     Private Sub vyplnFormular(ByVal serieaktualni As Byte, ByVal serieProfit As Single, ByVal celkemProfit As Single, ByVal serieSazka As Single)
@@ -133,16 +133,16 @@ Public Class antiMartingale
         If serieProfit = 0 Then
             LabelSerieProfit.Text = "0"
         Else
-            LabelSerieProfit.Text = Format(serieProfit, "# ###")
+            LabelSerieProfit.Text = serieProfit.ToString("#,###", tisiceMezerou)
         End If
 
         If celkemProfit = 0 Then
             LabelCelkovyProfit.Text = "0"
         Else
-            LabelCelkovyProfit.Text = Format(celkemProfit, "# ###")
+            LabelCelkovyProfit.Text = celkemProfit.ToString("#,###", tisiceMezerou)
         End If
 
-        LabelVsaditKolik.Text = Format(serieSazka, "# ###")
+        LabelVsaditKolik.Text = serieSazka.ToString("#,###", tisiceMezerou)
     End Sub
 
     ''' <summary>
@@ -257,6 +257,10 @@ Public Class antiMartingale
                 Label8.Text = My.Resources.jAnglicky.PrvniSazka
                 Label7.Text = My.Resources.jAnglicky.KolikSerii
         End Select
+        If RadioButton_cerna.Checked Then LabelTypSazeni.Text = RadioButton_cerna.Text
+        If RadioButton_cervena.Checked Then LabelTypSazeni.Text = RadioButton_cervena.Text
+        If RadioButton_licha.Checked Then LabelTypSazeni.Text = RadioButton_licha.Text
+        If RadioButton_suda.Checked Then LabelTypSazeni.Text = RadioButton_suda.Text
     End Sub
 
 End Class

@@ -156,15 +156,15 @@ Public Class antiDalembert
         If serieProfit = 0 Then
             LabelSerieProfit.Text = "0"
         Else
-            LabelSerieProfit.Text = Format(serieProfit, "# ###")
+            LabelSerieProfit.Text = serieProfit.ToString("#,###", tisiceMezerou)
         End If
         If celkemProfit = 0 Then
             LabelCelkovyProfit.Text = "0"
         Else
-            LabelCelkovyProfit.Text = Format(celkemProfit, "# ###")
+            LabelCelkovyProfit.Text = celkemProfit.ToString("#,###", tisiceMezerou)
         End If
 
-        LabelVsaditKolik.Text = Format(serieSazka, "# ###")
+        LabelVsaditKolik.Text = serieSazka.ToString("#,###", tisiceMezerou)
     End Sub
 
     ''' <summary>
@@ -245,8 +245,7 @@ Public Class antiDalembert
 
     ''' <summary>
     ''' Low and high menu items and buttons are not touched here; they keep their numeric range text
-    ''' in either language. LabelTypSazeni keeps its current language until another bet type is
-    ''' selected.
+    ''' in either language. LabelTypSazeni then takes the checked bet's new caption.
     ''' </summary>
     Public Sub zmenJazyk(ByVal jakyJazyk As Byte)
         Select Case jakyJazyk
@@ -288,5 +287,9 @@ Public Class antiDalembert
 
 
         End Select
+        If RadioButton_cerna.Checked Then LabelTypSazeni.Text = RadioButton_cerna.Text
+        If RadioButton_cervena.Checked Then LabelTypSazeni.Text = RadioButton_cervena.Text
+        If RadioButton_licha.Checked Then LabelTypSazeni.Text = RadioButton_licha.Text
+        If RadioButton_suda.Checked Then LabelTypSazeni.Text = RadioButton_suda.Text
     End Sub
 End Class

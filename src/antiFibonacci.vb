@@ -102,22 +102,22 @@ Public Class antiFibonacci
     ''' </summary>
     Private Sub vyplnFormular(ByVal serieaktualni As Byte, ByVal serieProfit As Single, ByVal celkemProfit As Single, ByVal serieSazka As Single)
         LabelSerie.Text = serieaktualni
-        ' Format$ with "# ###" turns zero into an empty string, so 0 is written explicitly.
+        ' "#,###" turns zero into an empty string, so 0 is written explicitly.
         ' Nonzero values are grouped with a space, e.g. -1150 becomes "-1 150".
         If serieProfit = 0 Then
             LabelSerieProfit.Text = "0"
         Else
-            LabelSerieProfit.Text = Format$(serieProfit, "# ###")
+            LabelSerieProfit.Text = serieProfit.ToString("#,###", tisiceMezerou)
         End If
 
         If celkemProfit = 0 Then
             LabelCelkovyProfit.Text = "0"
         Else
-            LabelCelkovyProfit.Text = Format$(celkemProfit, "# ###")
+            LabelCelkovyProfit.Text = celkemProfit.ToString("#,###", tisiceMezerou)
         End If
 
         ' The stake has no zero branch, so a stake of 0 would show as an empty label.
-        LabelVsaditKolik.Text = Format$(serieSazka, "# ###")
+        LabelVsaditKolik.Text = serieSazka.ToString("#,###", tisiceMezerou)
     End Sub
 
     Private Sub vymazCislaNaFormulari()
@@ -225,6 +225,10 @@ Public Class antiFibonacci
                 Label8.Text = My.Resources.jAnglicky.PrvniSazka
                 Label7.Text = My.Resources.jAnglicky.KolikSerii
         End Select
+        If RadioButton_cerna.Checked Then LabelTypSazeni.Text = RadioButton_cerna.Text
+        If RadioButton_cervena.Checked Then LabelTypSazeni.Text = RadioButton_cervena.Text
+        If RadioButton_licha.Checked Then LabelTypSazeni.Text = RadioButton_licha.Text
+        If RadioButton_suda.Checked Then LabelTypSazeni.Text = RadioButton_suda.Text
     End Sub
 
     Private Sub LabelTypSazeni_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelTypSazeni.Click

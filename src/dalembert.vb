@@ -130,16 +130,16 @@ Public Class dalembert
         If (serieProfit = 0) Then
             LabelSerieProfit.Text = "0"
         Else
-            LabelSerieProfit.Text = Format(serieProfit, "# ###")
+            LabelSerieProfit.Text = serieProfit.ToString("#,###", tisiceMezerou)
         End If
 
         If celkemProfit = 0 Then
             LabelCelkovyProfit.Text = "0"
         Else
-            LabelCelkovyProfit.Text = Format(celkemProfit, "# ###")
+            LabelCelkovyProfit.Text = celkemProfit.ToString("#,###", tisiceMezerou)
         End If
         ' The next stake is formatted without a zero case, unlike the two profit labels above.
-        LabelVsaditKolik.Text = Format(serieSazka, "# ###")
+        LabelVsaditKolik.Text = serieSazka.ToString("#,###", tisiceMezerou)
     End Sub
 
     ''' <summary>
@@ -225,8 +225,8 @@ Public Class dalembert
     End Sub
     ''' <summary>
     ''' 1 switches to Czech and 2 to English. Other values change nothing. The low and high captions
-    ''' are numeric ranges, so they are not translated. LabelTypSazeni keeps its text until the next
-    ''' bet is selected.
+    ''' are numeric ranges, so they are not translated. LabelTypSazeni then takes the
+    ''' checked bet's new caption.
     ''' </summary>
     Sub zmenJazyk(ByVal jakyJazyk As Byte)
         Select Case jakyJazyk
@@ -265,6 +265,10 @@ Public Class dalembert
                 Label8.Text = My.Resources.jAnglicky.PrvniSazka
                 Label7.Text = My.Resources.jAnglicky.KolikSerii
         End Select
+        If RadioButton_cerna.Checked Then LabelTypSazeni.Text = RadioButton_cerna.Text
+        If RadioButton_cervena.Checked Then LabelTypSazeni.Text = RadioButton_cervena.Text
+        If RadioButton_licha.Checked Then LabelTypSazeni.Text = RadioButton_licha.Text
+        If RadioButton_suda.Checked Then LabelTypSazeni.Text = RadioButton_suda.Text
     End Sub
 
     Private Sub LabelSystem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelSystem.Click

@@ -23,6 +23,11 @@ Module deklarace
     Public _cPrispejte As New prispejte
 
     ''' <summary>
+    ''' The panels' amounts group thousands with a space, whatever the culture.
+    ''' </summary>
+    Public ReadOnly tisiceMezerou As New Globalization.NumberFormatInfo With {.NumberGroupSeparator = " "}
+
+    ''' <summary>
     ''' Named in ruleta.prirad_tah; no such panel exists, so this stays Nothing.
     ''' </summary>
     Public _cKralovsky As Object

@@ -135,7 +135,7 @@ Public Class dveNahoruDveDolu
     End Sub
 
     ''' <summary>
-    ''' With "# ###", 1150 shows as "1 150" and -1150 as "-1 150". Fractions of a Single are rounded
+    ''' With "#,###" and tisiceMezerou, 1150 shows as "1 150" and -1150 as "-1 150". Fractions of a Single are rounded
     ''' away, and zero is written as "0" so the label shows a digit.
     ''' </summary>
     Private Sub vyplnFormular(ByVal serieaktualni As Byte, ByVal serieProfit As Single, ByVal celkemProfit As Single, ByVal serieSazka As Single)
@@ -144,16 +144,16 @@ Public Class dveNahoruDveDolu
         If serieProfit = 0 Then
             LabelSerieProfit.Text = "0"
         Else
-            LabelSerieProfit.Text = Format(serieProfit, "# ###")
+            LabelSerieProfit.Text = serieProfit.ToString("#,###", tisiceMezerou)
         End If
 
         If celkemProfit = 0 Then
             LabelCelkovyProfit.Text = "0"
         Else
-            LabelCelkovyProfit.Text = Format(celkemProfit, "# ###")
+            LabelCelkovyProfit.Text = celkemProfit.ToString("#,###", tisiceMezerou)
         End If
 
-        LabelVsaditKolik.Text = Format(serieSazka, "# ###")
+        LabelVsaditKolik.Text = serieSazka.ToString("#,###", tisiceMezerou)
     End Sub
 
     ''' <summary>
@@ -271,5 +271,9 @@ Public Class dveNahoruDveDolu
                 Label8.Text = My.Resources.jAnglicky.PrvniSazka
                 Label7.Text = My.Resources.jAnglicky.KolikSerii
         End Select
+        If RadioButton_cerna.Checked Then LabelTypSazeni.Text = RadioButton_cerna.Text
+        If RadioButton_cervena.Checked Then LabelTypSazeni.Text = RadioButton_cervena.Text
+        If RadioButton_licha.Checked Then LabelTypSazeni.Text = RadioButton_licha.Text
+        If RadioButton_suda.Checked Then LabelTypSazeni.Text = RadioButton_suda.Text
     End Sub
 End Class

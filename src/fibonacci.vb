@@ -151,9 +151,9 @@ Public Class fibonacci
 
         Else
 
-            ' The "# ###" pattern prints nothing for zero, hence the explicit "0" branch. The
+            ' The "#,###" pattern prints nothing for zero, hence the explicit "0" branch. The
             ' value is rounded to a whole number, e.g. -1150.4 gives "-1 150".
-            Me.LabelSerieProfit.Text = Format(serieProfit, "# ###")
+            Me.LabelSerieProfit.Text = serieProfit.ToString("#,###", tisiceMezerou)
 
         End If
 
@@ -164,12 +164,12 @@ Public Class fibonacci
 
         Else
 
-            Me.LabelCelkovyProfit.Text = Format(celkemProfit, "# ###")
+            Me.LabelCelkovyProfit.Text = celkemProfit.ToString("#,###", tisiceMezerou)
 
         End If
 
         ' There is no zero guard here, unlike the two profit labels above.
-        Me.LabelVsaditKolik.Text = Format(serieSazka, "# ###")
+        Me.LabelVsaditKolik.Text = serieSazka.ToString("#,###", tisiceMezerou)
 
 
     End Sub
@@ -323,6 +323,10 @@ Public Class fibonacci
                 Me.Label7.Text = My.Resources.jAnglicky.KolikSerii
 
         End Select
+        If RadioButton_cerna.Checked Then LabelTypSazeni.Text = RadioButton_cerna.Text
+        If RadioButton_cervena.Checked Then LabelTypSazeni.Text = RadioButton_cervena.Text
+        If RadioButton_licha.Checked Then LabelTypSazeni.Text = RadioButton_licha.Text
+        If RadioButton_suda.Checked Then LabelTypSazeni.Text = RadioButton_suda.Text
 
     End Sub
 

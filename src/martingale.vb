@@ -144,27 +144,27 @@ Public Class martingale
     End Sub
 
     ''' <summary>
-    ''' The "# ###" format has no decimal places, so the Single values are shown rounded to whole
+    ''' The "#,###" format has no decimal places, so the Single values are shown rounded to whole
     ''' numbers, for example 1150 as "1 150".
     ''' </summary>
     Private Sub vyplnFormular(ByVal serieaktualni As Byte, ByVal serieProfit As Single, ByVal celkemProfit As Single, ByVal serieSazka As Single)
         LabelSerie.Text = serieaktualni
-        ' With "# ###" a value of zero formats to an empty string, so zero is written out as "0"
+        ' With "#,###" a value of zero formats to an empty string, so zero is written out as "0"
         ' explicitly.
         If serieProfit = 0 Then
             LabelSerieProfit.Text = "0"
         Else
-            LabelSerieProfit.Text = Format(serieProfit, "# ###")
+            LabelSerieProfit.Text = serieProfit.ToString("#,###", tisiceMezerou)
         End If
 
 
         If celkemProfit = 0 Then
             LabelCelkovyProfit.Text = "0"
         Else
-            LabelCelkovyProfit.Text = Format(celkemProfit, "# ###")
+            LabelCelkovyProfit.Text = celkemProfit.ToString("#,###", tisiceMezerou)
         End If
 
-        LabelVsaditKolik.Text = Format(serieSazka, "# ###")
+        LabelVsaditKolik.Text = serieSazka.ToString("#,###", tisiceMezerou)
 
     End Sub
 
@@ -288,6 +288,10 @@ Public Class martingale
                 Label7.Text = My.Resources.jAnglicky.KolikSerii
 
         End Select
+        If RadioButton_cerna.Checked Then LabelTypSazeni.Text = RadioButton_cerna.Text
+        If RadioButton_cervena.Checked Then LabelTypSazeni.Text = RadioButton_cervena.Text
+        If RadioButton_licha.Checked Then LabelTypSazeni.Text = RadioButton_licha.Text
+        If RadioButton_suda.Checked Then LabelTypSazeni.Text = RadioButton_suda.Text
     End Sub
 
 End Class

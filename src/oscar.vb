@@ -129,25 +129,25 @@ Public Class oscar
     End Sub
 
     ''' <summary>
-    ''' "# ###" has no required digit, so a zero would print with no digits. That is why zero is
-    ''' written as "0" directly. Fractions are rounded away. Digits beyond the pattern go to the
-    ''' leftmost "#", so 1150 shows as "1 150" and 1234567 as "1234 567".
+    ''' "#,###" has no required digit, so a zero would print with no digits. That is why zero is
+    ''' written as "0" directly. Fractions are rounded away. tisiceMezerou groups every three
+    ''' digits with a space, so 1150 shows as "1 150" and 1234567 as "1 234 567".
     ''' </summary>
     Private Sub vyplnFormular(ByVal serieaktualni As Byte, ByVal serieProfit As Single, ByVal celkemProfit As Single, ByVal serieSazka As Single)
         LabelSerie.Text = serieaktualni
         If serieProfit = 0 Then
             LabelSerieProfit.Text = "0"
         Else
-            LabelSerieProfit.Text = Format(serieProfit, "# ###")
+            LabelSerieProfit.Text = serieProfit.ToString("#,###", tisiceMezerou)
         End If
 
         If celkemProfit = 0 Then
             LabelCelkovyProfit.Text = "0"
         Else
-            LabelCelkovyProfit.Text = Format(celkemProfit, "# ###")
+            LabelCelkovyProfit.Text = celkemProfit.ToString("#,###", tisiceMezerou)
         End If
 
-        LabelVsaditKolik.Text = Format(serieSazka, "# ###")
+        LabelVsaditKolik.Text = serieSazka.ToString("#,###", tisiceMezerou)
 
     End Sub
 
@@ -228,8 +228,7 @@ Public Class oscar
 
     ''' <summary>
     ''' The 1-18 and 19-36 texts are the same in both languages, so they are not set. LabelTypSazeni
-    ''' is not updated here. It picks up the language on the next bet change, through
-    ''' vyberTypuSazeni.
+    ''' then takes the checked bet's new caption.
     ''' </summary>
     Public Sub zmenJazyk(ByVal jakyJazyk As Byte)
         Select Case jakyJazyk
@@ -272,6 +271,10 @@ Public Class oscar
                 Label8.Text = My.Resources.jAnglicky.PrvniSazka
                 Label7.Text = My.Resources.jAnglicky.KolikSerii
         End Select
+        If RadioButton_cerna.Checked Then LabelTypSazeni.Text = RadioButton_cerna.Text
+        If RadioButton_cervena.Checked Then LabelTypSazeni.Text = RadioButton_cervena.Text
+        If RadioButton_licha.Checked Then LabelTypSazeni.Text = RadioButton_licha.Text
+        If RadioButton_suda.Checked Then LabelTypSazeni.Text = RadioButton_suda.Text
 
     End Sub
 End Class

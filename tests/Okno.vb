@@ -29,7 +29,7 @@ Module Okno
 
     ''' <summary>
     ''' The four figures a system panel shows: series step, next stake, series profit, total profit.
-    ''' Spaces are dropped, since "# ###" groups digits and Mono puts one after the minus sign.
+    ''' Spaces are dropped, since the panels group thousands with a space.
     ''' </summary>
     Function cisla(ByVal panel As Control) As String
         Dim popisky() As String = {"LabelSerie", "LabelVsaditKolik", "LabelSerieProfit", "LabelCelkovyProfit"}
