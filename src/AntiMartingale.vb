@@ -125,8 +125,8 @@ Public Class antiMartingale
 
     ''' <summary>
     ''' "#,###" with tisiceMezerou puts a space between thousands and drops decimals, so -1150
-    ''' becomes "-1 150" and 1279872 becomes "1 279 872". It produces no digits for zero, so zero is written as "0"
-    ''' explicitly.
+    ''' becomes "-1 150" and 1279872 becomes "1 279 872". It produces no digits for zero, so zero
+    ''' is written as "0" explicitly.
     ''' </summary>
     Private Sub vyplnFormular(ByVal serieaktualni As Byte, ByVal serieProfit As Single, ByVal celkemProfit As Single, ByVal serieSazka As Single)
         LabelSerie.Text = serieaktualni

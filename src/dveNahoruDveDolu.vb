@@ -135,8 +135,8 @@ Public Class dveNahoruDveDolu
     End Sub
 
     ''' <summary>
-    ''' With "#,###" and tisiceMezerou, 1150 shows as "1 150" and -1150 as "-1 150". Fractions of a Single are rounded
-    ''' away, and zero is written as "0" so the label shows a digit.
+    ''' With "#,###" and tisiceMezerou, 1150 shows as "1 150" and -1150 as "-1 150". Fractions of
+    ''' a Single are rounded away, and zero is written as "0" so the label shows a digit.
     ''' </summary>
     Private Sub vyplnFormular(ByVal serieaktualni As Byte, ByVal serieProfit As Single, ByVal celkemProfit As Single, ByVal serieSazka As Single)
         LabelSerie.Text = serieaktualni
