@@ -22,39 +22,39 @@ Public Class systemAntiFibonacci
     End Structure
 
     Public Sub vynulujSerieaktualni()
-        hra(CInt(barvaCervena)).serieAktualni = 1
-        hra(CInt(barvaCerna)).serieAktualni = 1
-        hra(CInt(barvaSuda)).serieAktualni = 1
-        hra(CInt(barvaLicha)).serieAktualni = 1
-        hra(CInt(barvaNizka)).serieAktualni = 1
-        hra(CInt(barvaVysoka)).serieAktualni = 1
+        hra(barvaCervena).serieAktualni = 1
+        hra(barvaCerna).serieAktualni = 1
+        hra(barvaSuda).serieAktualni = 1
+        hra(barvaLicha).serieAktualni = 1
+        hra(barvaNizka).serieAktualni = 1
+        hra(barvaVysoka).serieAktualni = 1
     End Sub
 
     Public Sub vynulujSerieSazka()
-        hra(CInt(barvaCervena)).serieSazka = hra(CInt(barvaCervena)).zakladniSazka
-        hra(CInt(barvaCerna)).serieSazka = hra(CInt(barvaCerna)).zakladniSazka
-        hra(CInt(barvaSuda)).serieSazka = hra(CInt(barvaSuda)).zakladniSazka
-        hra(CInt(barvaLicha)).serieSazka = hra(CInt(barvaLicha)).zakladniSazka
-        hra(CInt(barvaNizka)).serieSazka = hra(CInt(barvaNizka)).zakladniSazka
-        hra(CInt(barvaVysoka)).serieSazka = hra(CInt(barvaVysoka)).zakladniSazka
+        hra(barvaCervena).serieSazka = hra(barvaCervena).zakladniSazka
+        hra(barvaCerna).serieSazka = hra(barvaCerna).zakladniSazka
+        hra(barvaSuda).serieSazka = hra(barvaSuda).zakladniSazka
+        hra(barvaLicha).serieSazka = hra(barvaLicha).zakladniSazka
+        hra(barvaNizka).serieSazka = hra(barvaNizka).zakladniSazka
+        hra(barvaVysoka).serieSazka = hra(barvaVysoka).zakladniSazka
     End Sub
 
     Public Sub vynulujCelkemProfit()
-        hra(CInt(barvaCervena)).celkemProfit = 0
-        hra(CInt(barvaCerna)).celkemProfit = 0
-        hra(CInt(barvaSuda)).celkemProfit = 0
-        hra(CInt(barvaLicha)).celkemProfit = 0
-        hra(CInt(barvaNizka)).celkemProfit = 0
-        hra(CInt(barvaVysoka)).celkemProfit = 0
+        hra(barvaCervena).celkemProfit = 0
+        hra(barvaCerna).celkemProfit = 0
+        hra(barvaSuda).celkemProfit = 0
+        hra(barvaLicha).celkemProfit = 0
+        hra(barvaNizka).celkemProfit = 0
+        hra(barvaVysoka).celkemProfit = 0
     End Sub
 
     Public Sub vynulujSerieProfit()
-        hra(CInt(barvaCervena)).serieProfit = 0
-        hra(CInt(barvaCerna)).serieProfit = 0
-        hra(CInt(barvaSuda)).serieProfit = 0
-        hra(CInt(barvaLicha)).serieProfit = 0
-        hra(CInt(barvaNizka)).serieProfit = 0
-        hra(CInt(barvaVysoka)).serieProfit = 0
+        hra(barvaCervena).serieProfit = 0
+        hra(barvaCerna).serieProfit = 0
+        hra(barvaSuda).serieProfit = 0
+        hra(barvaLicha).serieProfit = 0
+        hra(barvaNizka).serieProfit = 0
+        hra(barvaVysoka).serieProfit = 0
     End Sub
 
     Public Sub vynulujVse()
@@ -72,42 +72,42 @@ Public Class systemAntiFibonacci
         'Pokud vypadla nula
         If _blnZjistiJeNula = True Then
             'prohra vsem
-            prohra(CInt(barvaCervena))
-            prohra(CInt(barvaCerna))
-            prohra(CInt(barvaSuda))
-            prohra(CInt(barvaLicha))
-            prohra(CInt(barvaNizka))
-            prohra(CInt(barvaVysoka))
+            prohra(barvaCervena)
+            prohra(barvaCerna)
+            prohra(barvaSuda)
+            prohra(barvaLicha)
+            prohra(barvaNizka)
+            prohra(barvaVysoka)
             'Pokud nevypadla nula jde se 
         Else
             'Zjisteni jestli nahodou nevypadla cerna barva
             Dim _blnZjistiJeCerna As Boolean = jeCerna()
             'jestli nevypadla cerna barva
             If _blnZjistiJeCerna = False Then
-                vyhra(CInt(barvaCervena))
-                prohra(CInt(barvaCerna))
+                vyhra(barvaCervena)
+                prohra(barvaCerna)
                 'Pokud vypadla cerna barva
             ElseIf _blnZjistiJeCerna = _blnNecoJeBuzeTrue Then
-                prohra(CInt(barvaCervena))
-                vyhra(CInt(barvaCerna))
+                prohra(barvaCervena)
+                vyhra(barvaCerna)
             End If
 
             Dim _blnZjistiJeSude As Boolean = jeSude()
             If _blnZjistiJeSude = _blnNecoJeBuzeTrue Then
-                vyhra(CInt(barvaSuda))
-                prohra(CInt(barvaLicha))
+                vyhra(barvaSuda)
+                prohra(barvaLicha)
             Else
-                prohra(CInt(barvaSuda))
-                vyhra(CInt(barvaLicha))
+                prohra(barvaSuda)
+                vyhra(barvaLicha)
             End If
 
             Dim _blnZjistiJeNizka As Boolean = jeNizka()
             If _blnZjistiJeNizka = _blnNecoJeBuzeTrue Then
-                vyhra(CInt(barvaNizka))
-                prohra(CInt(barvaVysoka))
+                vyhra(barvaNizka)
+                prohra(barvaVysoka)
             Else
-                prohra(CInt(barvaNizka))
-                vyhra(CInt(barvaVysoka))
+                prohra(barvaNizka)
+                vyhra(barvaVysoka)
             End If
         End If
     End Sub
