@@ -67,7 +67,6 @@ Public Class systemAntiDalembert
     Public Sub vypoctiTah()
         ' Zero debits all six bets. Otherwise each pair gets exactly one win and one loss per
         ' spin.
-        Dim _blnNecoJeBuze As Boolean = True
 
         'Ziskam jestli nahodou nevypadla nula
         Dim _blnZjistiJeNula As Boolean = jeNula()
@@ -89,13 +88,13 @@ Public Class systemAntiDalembert
                 vyhra(barvaCervena)
                 prohra(barvaCerna)
                 'Pokud vypadla cerna barva
-            ElseIf _blnZjistiJeCerna = _blnNecoJeBuze Then
+            ElseIf _blnZjistiJeCerna = True Then
                 prohra(barvaCervena)
                 vyhra(barvaCerna)
             End If
 
             Dim _blnZjistiJeSude As Boolean = jeSude()
-            If _blnZjistiJeSude = _blnNecoJeBuze Then
+            If _blnZjistiJeSude = True Then
                 vyhra(barvaSuda)
                 prohra(barvaLicha)
             Else
@@ -104,7 +103,7 @@ Public Class systemAntiDalembert
             End If
 
             Dim _blnZjistiJeNizka As Boolean = jeNizka()
-            If _blnZjistiJeNizka = _blnNecoJeBuze Then
+            If _blnZjistiJeNizka = True Then
                 vyhra(barvaNizka)
                 prohra(barvaVysoka)
             Else

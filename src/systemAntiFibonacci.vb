@@ -65,7 +65,6 @@ Public Class systemAntiFibonacci
     End Sub
 
     Public Sub vypoctiTah()
-        Dim _blnNecoJeBuzeTrue As Boolean = True
 
         'Ziskam jestli nahodou nevypadla nula
         Dim _blnZjistiJeNula As Boolean = jeNula()
@@ -87,13 +86,13 @@ Public Class systemAntiFibonacci
                 vyhra(barvaCervena)
                 prohra(barvaCerna)
                 'Pokud vypadla cerna barva
-            ElseIf _blnZjistiJeCerna = _blnNecoJeBuzeTrue Then
+            ElseIf _blnZjistiJeCerna = True Then
                 prohra(barvaCervena)
                 vyhra(barvaCerna)
             End If
 
             Dim _blnZjistiJeSude As Boolean = jeSude()
-            If _blnZjistiJeSude = _blnNecoJeBuzeTrue Then
+            If _blnZjistiJeSude = True Then
                 vyhra(barvaSuda)
                 prohra(barvaLicha)
             Else
@@ -102,7 +101,7 @@ Public Class systemAntiFibonacci
             End If
 
             Dim _blnZjistiJeNizka As Boolean = jeNizka()
-            If _blnZjistiJeNizka = _blnNecoJeBuzeTrue Then
+            If _blnZjistiJeNizka = True Then
                 vyhra(barvaNizka)
                 prohra(barvaVysoka)
             Else

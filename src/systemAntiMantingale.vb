@@ -62,7 +62,6 @@ Public Class systemAntiMantingale
     End Sub
 
     Public Sub vypoctiTah()
-        Dim _blnNecoJeBuzeTrue As Boolean = True
 
         'Ziskam jestli nahodou nevypadla nula
         Dim _blnZjistiJeNula As Boolean = jeNula()
@@ -84,13 +83,13 @@ Public Class systemAntiMantingale
                 vyhra(barvaCervena)
                 prohra(barvaCerna)
                 'Pokud vypadla cerna barva
-            ElseIf _blnZjistiJeCerna = _blnNecoJeBuzeTrue Then
+            ElseIf _blnZjistiJeCerna = True Then
                 prohra(barvaCervena)
                 vyhra(barvaCerna)
             End If
 
             Dim _blnZjistiJeSude As Boolean = jeSude()
-            If _blnZjistiJeSude = _blnNecoJeBuzeTrue Then
+            If _blnZjistiJeSude = True Then
                 vyhra(barvaSuda)
                 prohra(barvaLicha)
             Else
@@ -99,7 +98,7 @@ Public Class systemAntiMantingale
             End If
 
             Dim _blnZjistiJeNizka As Boolean = jeNizka()
-            If _blnZjistiJeNizka = _blnNecoJeBuzeTrue Then
+            If _blnZjistiJeNizka = True Then
                 vyhra(barvaNizka)
                 prohra(barvaVysoka)
             Else

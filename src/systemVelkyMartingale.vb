@@ -51,7 +51,6 @@ Public Class systemVelkyMartingale
     ''' 4 Nizka
     ''' 5 Vysoka</remarks> 
     Public Sub vypoctiTah()
-        Dim prujezd As Boolean = True
         ''jeNula???
         If Me.jeNula() = True Then
             Me.prohra(1)
@@ -67,7 +66,7 @@ Public Class systemVelkyMartingale
         If cerna = False Then
             Me.prohra(1)
             Me.vyhra(0)
-        ElseIf cerna = prujezd Then
+        ElseIf cerna = True Then
             Me.vyhra(1)
             Me.prohra(0)
         End If
@@ -76,7 +75,7 @@ Public Class systemVelkyMartingale
         If sude = False Then
             Me.prohra(3)
             Me.vyhra(2)
-        ElseIf sude = prujezd Then
+        ElseIf sude = True Then
             Me.vyhra(3)
             Me.prohra(2)
         End If
@@ -85,7 +84,7 @@ Public Class systemVelkyMartingale
         If nizka = False Then
             Me.prohra(4)
             Me.vyhra(5)
-        ElseIf nizka = prujezd Then
+        ElseIf nizka = True Then
             Me.vyhra(4)
             Me.prohra(5)
         End If
