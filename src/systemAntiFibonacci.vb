@@ -157,11 +157,11 @@ Public Class systemAntiFibonacci
     ''' ZakladniSerie 5: 0, 10, 10, 20, 30, 50. With ZakladniSerie below 2 only indices 0 and 1 are
     ''' set.
     ''' </summary>
-    Sub naplnRaduFib(ByVal barva1 As Byte)
+    Sub naplnRaduFib(ByVal barva As Byte)
         Dim i As Byte
         radaFib(0) = 0
-        radaFib(1) = CInt(hra(barva1).zakladniSazka)
-        For i = 2 To hra(barva1).ZakladniSerie
+        radaFib(1) = CInt(hra(barva).zakladniSazka)
+        For i = 2 To hra(barva).ZakladniSerie
             radaFib(i) = radaFib(i - 1) + radaFib(i - 2)
         Next i
     End Sub

@@ -270,9 +270,9 @@ Public Class systemFibonacci : Inherits urciTah
     ''' <summary>
     ''' vytvori pole do 1985 kedze navratova hodnota definovana podla listu ako taka moze mat len asi 36 alebo v rozsahu<s.c. tj o jedna viac -- od 0 >
     ''' </summary>
-    ''' <param name="barva1">aby som pri pocua vobecnosti vedel ktorim sa postupne idem prave zaoberat teda tiez menit</param>
+    ''' <param name="barva">aby som pri pocua vobecnosti vedel ktorim sa postupne idem prave zaoberat teda tiez menit</param>
     ''' <remarks>pri pocuate vyvinu list od 0 po 35, v pripade ze by nahodu mala barv1 id1-35 a zkladu seriu by bola 21</remarks>
-    Public Sub naplnRaduFib(ByVal barva1 As Byte)
+    Public Sub naplnRaduFib(ByVal barva As Byte)
 
         'vytvor rudu ktorá bude obsahova vsetky celky a vysledki tzn. Vzorce
         Dim i As Byte
@@ -281,13 +281,13 @@ Public Class systemFibonacci : Inherits urciTah
         radaFib(0) = 0
         ' Both callers pass the bet they settle, so its table is built from its own zakladniSazka
         ' and ZakladniSerie. CInt rounds halves to the even whole number, so a base of 2.5 gives 2.
-        radaFib(1) = CInt(hra(barva1).zakladniSazka)  ' hracie sumi na zazitaku
+        radaFib(1) = CInt(hra(barva).zakladniSazka)  ' hracie sumi na zazitaku
 
 
 
         ' A ZakladniSerie below 2 fills only entries 0 and 1. Entry n is the base times the nth
         ' Fibonacci number, which can pass Integer's range (index 28 with base 9999).
-        For i = 2 To hra(barva1).ZakladniSerie
+        For i = 2 To hra(barva).ZakladniSerie
             radaFib(i) = radaFib(i - 1) + radaFib(i - 2)
 
         Next
