@@ -34,9 +34,9 @@ Public Class antiMartingale
     Public Sub vyberTypuSazeni(ByVal pozadi As Object, ByVal textCesky As String, ByVal textAnglicky As String)
         Me.BackgroundImage = pozadi
         Select Case deklarace.vybranyJazyk
-            Case 2
+            Case cAJazyky.anglicky
                 LabelTypSazeni.Text = textAnglicky
-            Case 1
+            Case cAJazyky.cesky
                 LabelTypSazeni.Text = textCesky
         End Select
     End Sub
@@ -225,7 +225,7 @@ Public Class antiMartingale
     ''' </summary>
     Public Sub zmenJazyk(ByVal jakyJazyk As Byte)
         Select Case jakyJazyk
-            Case 1
+            Case cAJazyky.cesky
                 Label5.Text = My.Resources.jCesky.CelkovyZisk
                 RadioButton_cerna.Text = My.Resources.jCesky.Cerna
                 RadioButton_cervena.Text = My.Resources.jCesky.Cervena
@@ -241,7 +241,7 @@ Public Class antiMartingale
                 Label8.Text = My.Resources.jCesky.PrvniSazka
                 Label7.Text = My.Resources.jCesky.KolikSerii
 
-            Case 2
+            Case cAJazyky.anglicky
                 Label5.Text = My.Resources.jAnglicky.CelkovyZisk
                 RadioButton_cerna.Text = My.Resources.jAnglicky.Cerna
                 RadioButton_cervena.Text = My.Resources.jAnglicky.Cervena

@@ -24,9 +24,9 @@ Public Class antiFibonacci
         ' Only 1 (Czech) and 2 (English) are handled. Any other value changes the background but
         ' leaves the bet-type text as it was.
         Select Case deklarace.vybranyJazyk
-            Case 1
+            Case cAJazyky.cesky
                 LabelTypSazeni.Text = textCesky
-            Case 2
+            Case cAJazyky.anglicky
                 LabelTypSazeni.Text = textAnglicky
         End Select
     End Sub
@@ -194,7 +194,7 @@ Public Class antiFibonacci
     ''' </summary>
     Public Sub zmenJazyk(ByVal jakyJazyk As Byte)
         Select Case jakyJazyk
-            Case 1 ' cesky
+            Case cAJazyky.cesky
                 Label5.Text = My.Resources.jCesky.CelkovyZisk
                 RadioButton_cerna.Text = My.Resources.jCesky.Cerna
                 RadioButton_cervena.Text = My.Resources.jCesky.Cervena
@@ -209,7 +209,7 @@ Public Class antiFibonacci
                 Label3.Text = My.Resources.jCesky.ProfitVSerii
                 Label8.Text = My.Resources.jCesky.PrvniSazka
                 Label7.Text = My.Resources.jCesky.KolikSerii
-            Case 2 ' anglicky
+            Case cAJazyky.anglicky
                 Label5.Text = My.Resources.jAnglicky.CelkovyZisk
                 RadioButton_cerna.Text = My.Resources.jAnglicky.Cerna
                 RadioButton_cervena.Text = My.Resources.jAnglicky.Cervena

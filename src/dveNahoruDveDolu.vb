@@ -30,9 +30,9 @@ Public Class dveNahoruDveDolu
     Public Sub vyberTypuSazeni(ByVal pozadi As Object, ByVal textCesky As String, ByVal textAnglicky As String)
         Me.BackgroundImage = pozadi
         Select Case vybranyJazyk
-            Case 2
+            Case cAJazyky.anglicky
                 LabelTypSazeni.Text = textAnglicky
-            Case 1
+            Case cAJazyky.cesky
                 LabelTypSazeni.Text = textCesky
         End Select
     End Sub
@@ -238,7 +238,7 @@ Public Class dveNahoruDveDolu
     ''' </summary>
     Public Sub zmenJazyk(ByVal jakyJazyk As Byte)
         Select Case jakyJazyk
-            Case 1
+            Case cAJazyky.cesky
                 Label5.Text = My.Resources.jCesky.CelkovyZisk
                 RadioButton_cerna.Text = My.Resources.jCesky.Cerna
                 RadioButton_cervena.Text = My.Resources.jCesky.Cervena
@@ -254,7 +254,7 @@ Public Class dveNahoruDveDolu
                 Label3.Text = My.Resources.jCesky.ProfitVSerii
                 Label8.Text = My.Resources.jCesky.PrvniSazka
                 Label7.Text = My.Resources.jCesky.KolikSerii
-            Case 2
+            Case cAJazyky.anglicky
                 Label5.Text = My.Resources.jAnglicky.CelkovyZisk
                 RadioButton_cerna.Text = My.Resources.jAnglicky.Cerna
                 RadioButton_cervena.Text = My.Resources.jAnglicky.Cervena

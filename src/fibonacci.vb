@@ -33,11 +33,11 @@ Public Class fibonacci
         ' Language 1 is Czech and 2 is English. Any other value leaves the label text as it was.
         Select Case vybranyJazyk
 
-            Case 2
+            Case cAJazyky.anglicky
 
                 Me.LabelTypSazeni.Text = textAnglicky
 
-            Case 1
+            Case cAJazyky.cesky
 
                 Me.LabelTypSazeni.Text = textCesky
 
@@ -278,7 +278,7 @@ Public Class fibonacci
 
         Select Case jakyJazyk
 
-            Case 1
+            Case cAJazyky.cesky
 
                 Me.Label5.Text = My.Resources.jCesky.CelkovyZisk
 
@@ -299,7 +299,7 @@ Public Class fibonacci
                 Me.Label8.Text = My.Resources.jCesky.PrvniSazka
                 Me.Label7.Text = My.Resources.jCesky.KolikSerii
 
-            Case 2
+            Case cAJazyky.anglicky
 
 
                 Me.Label5.Text = My.Resources.jAnglicky.CelkovyZisk

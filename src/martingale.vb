@@ -35,9 +35,9 @@ Public Class martingale
         Me.BackgroundImage = pozadi
         Select Case deklarace.vybranyJazyk
 
-            Case 2
+            Case cAJazyky.anglicky
                 LabelTypSazeni.Text = textAnglicky
-            Case 1
+            Case cAJazyky.cesky
                 LabelTypSazeni.Text = textCesky
         End Select
     End Sub
@@ -252,7 +252,7 @@ Public Class martingale
     ''' </summary>
     Public Sub zmenJazyk(ByVal jakyJazyk As Byte)
         Select Case jakyJazyk
-            Case 1
+            Case cAJazyky.cesky
                 Label5.Text = My.Resources.jCesky.CelkovyZisk
                 RadioButton_cerna.Text = My.Resources.jCesky.Cerna
                 RadioButton_cervena.Text = My.Resources.jCesky.Cervena
@@ -269,7 +269,7 @@ Public Class martingale
                 Label3.Text = My.Resources.jCesky.ProfitVSerii
                 Label8.Text = My.Resources.jCesky.PrvniSazka
                 Label7.Text = My.Resources.jCesky.KolikSerii
-            Case 2
+            Case cAJazyky.anglicky
                 Label5.Text = My.Resources.jAnglicky.CelkovyZisk
                 RadioButton_cerna.Text = My.Resources.jAnglicky.Cerna
                 RadioButton_cervena.Text = My.Resources.jAnglicky.Cervena

@@ -34,9 +34,9 @@ Public Class oscar
         Me.BackgroundImage = pozadi
 
         Select Case deklarace.vybranyJazyk
-            Case Is = 2
+            Case cAJazyky.anglicky
                 LabelTypSazeni.Text = textAnglicky
-            Case Is = 1
+            Case cAJazyky.cesky
                 LabelTypSazeni.Text = textCesky
         End Select
 
@@ -232,7 +232,7 @@ Public Class oscar
     ''' </summary>
     Public Sub zmenJazyk(ByVal jakyJazyk As Byte)
         Select Case jakyJazyk
-            Case Is = 1
+            Case cAJazyky.cesky
                 Label5.Text = My.Resources.jCesky.CelkovyZisk
 
                 RadioButton_cerna.Text = My.Resources.jCesky.Cerna
@@ -251,7 +251,7 @@ Public Class oscar
                 Label3.Text = My.Resources.jCesky.ProfitVSerii
                 Label8.Text = My.Resources.jCesky.PrvniSazka
                 Label7.Text = My.Resources.jCesky.KolikSerii
-            Case Is = 2
+            Case cAJazyky.anglicky
                 Label5.Text = My.Resources.jAnglicky.CelkovyZisk
 
                 RadioButton_cerna.Text = My.Resources.jAnglicky.Cerna

@@ -241,12 +241,12 @@ Public Class ruleta
     ''' </summary>
     Public Sub zmenJazyk(ByVal jaky As Byte)
         Select Case jaky
-            Case 1
+            Case cAJazyky.cesky
                 LabelSystem.Text = My.Resources.jCesky.Ruleta
                 VymažToolStripMenuItem.Text = My.Resources.jCesky.Vymaž
                 UložČíslaToolStripMenuItem.Text = My.Resources.jCesky.UlozCisla
                 NačtiČíslaToolStripMenuItem.Text = My.Resources.jCesky.NactiCisla
-            Case 2
+            Case cAJazyky.anglicky
                 LabelSystem.Text = My.Resources.jAnglicky.Ruleta
                 VymažToolStripMenuItem.Text = My.Resources.jAnglicky.Vymaž
                 UložČíslaToolStripMenuItem.Text = My.Resources.jAnglicky.UlozCisla

@@ -31,9 +31,9 @@ Public Class velkyMartingale
         Select Case deklarace.vybranyJazyk
 
 
-            Case 2
+            Case cAJazyky.anglicky
                 LabelTypSazeni.Text = textAnglicky
-            Case 1
+            Case cAJazyky.cesky
                 LabelTypSazeni.Text = textCesky
         End Select
     End Sub
@@ -210,7 +210,7 @@ Public Class velkyMartingale
         ' 1 is Czech and 2 is English. The 1-18 and 19-36 captions read the same in both languages
         ' and are not set here.
         Select Case jakyJazyk
-            Case 1
+            Case cAJazyky.cesky
                 Label5.Text = My.Resources.jCesky.CelkovyZisk
                 RadioButton_cerna.Text = My.Resources.jCesky.Cerna
                 RadioButton_cervena.Text = My.Resources.jCesky.Cervena
@@ -230,7 +230,7 @@ Public Class velkyMartingale
                 Label8.Text = My.Resources.jCesky.PrvniSazka
                 Label7.Text = My.Resources.jCesky.KolikSerii
 
-            Case 2
+            Case cAJazyky.anglicky
                 Label5.Text = My.Resources.jAnglicky.CelkovyZisk
                 RadioButton_cerna.Text = My.Resources.jAnglicky.Cerna
                 RadioButton_cervena.Text = My.Resources.jAnglicky.Cervena
