@@ -56,12 +56,12 @@ Public Class systemMartingale : Inherits urciTah
     Public Sub vynulujSerieaktualni()
 
         'vynuluj serieAktualni
-        hra(3).serieAktualni = 1
-        hra(2).serieAktualni = 1
-        hra(1).serieAktualni = 1
-        hra(0).serieAktualni = 1
-        hra(4).serieAktualni = 1
-        hra(5).serieAktualni = 1
+        hra(barvaSuda).serieAktualni = 1
+        hra(barvaLicha).serieAktualni = 1
+        hra(barvaCerna).serieAktualni = 1
+        hra(barvaCervena).serieAktualni = 1
+        hra(barvaNizka).serieAktualni = 1
+        hra(barvaVysoka).serieAktualni = 1
 
 
     End Sub
@@ -71,12 +71,12 @@ Public Class systemMartingale : Inherits urciTah
     ''' </summary>
     Public Sub vynulujSerieSazka()
         'vynuluj serieSazka
-        hra(3).serieSazka = hra(3).zakladniSazka
-        hra(2).serieSazka = hra(2).zakladniSazka
-        hra(1).serieSazka = hra(1).zakladniSazka
-        hra(0).serieSazka = hra(0).zakladniSazka
-        hra(4).serieSazka = hra(4).zakladniSazka
-        hra(5).serieSazka = hra(5).zakladniSazka
+        hra(barvaSuda).serieSazka = hra(barvaSuda).zakladniSazka
+        hra(barvaLicha).serieSazka = hra(barvaLicha).zakladniSazka
+        hra(barvaCerna).serieSazka = hra(barvaCerna).zakladniSazka
+        hra(barvaCervena).serieSazka = hra(barvaCervena).zakladniSazka
+        hra(barvaNizka).serieSazka = hra(barvaNizka).zakladniSazka
+        hra(barvaVysoka).serieSazka = hra(barvaVysoka).zakladniSazka
 
     End Sub
 
@@ -85,12 +85,12 @@ Public Class systemMartingale : Inherits urciTah
     ''' </summary>
     Public Sub vynulujCelkemProfit()
         'vynuluj CelkemProfit
-        hra(3).celkemProfit = 0
-        hra(2).celkemProfit = 0
-        hra(1).celkemProfit = 0
-        hra(0).celkemProfit = 0
-        hra(4).celkemProfit = 0
-        hra(5).celkemProfit = 0
+        hra(barvaSuda).celkemProfit = 0
+        hra(barvaLicha).celkemProfit = 0
+        hra(barvaCerna).celkemProfit = 0
+        hra(barvaCervena).celkemProfit = 0
+        hra(barvaNizka).celkemProfit = 0
+        hra(barvaVysoka).celkemProfit = 0
     End Sub
 
     ''' <summary>
@@ -99,12 +99,12 @@ Public Class systemMartingale : Inherits urciTah
     ''' <remarks>je sucast vynulujvis()</remarks>
     Public Sub vynulujSerieProfit()
         'vynuluj SerieProfit
-        hra(3).serieProfit = 0
-        hra(2).serieProfit = 0
-        hra(1).serieProfit = 0
-        hra(0).serieProfit = 0
-        hra(4).serieProfit = 0
-        hra(5).serieProfit = 0
+        hra(barvaSuda).serieProfit = 0
+        hra(barvaLicha).serieProfit = 0
+        hra(barvaCerna).serieProfit = 0
+        hra(barvaCervena).serieProfit = 0
+        hra(barvaNizka).serieProfit = 0
+        hra(barvaVysoka).serieProfit = 0
 
     End Sub
 
@@ -129,40 +129,40 @@ Public Class systemMartingale : Inherits urciTah
         Const JE As Boolean = True
         'vynulovanie vsetkeho vyjma hracej suimy (vyhra, pri prehre)
         If (jeNula()) Then
-            prohra(1)
-            prohra(0)
-            prohra(3)
-            prohra(2)
-            prohra(4)
-            prohra(5)
+            prohra(barvaCerna)
+            prohra(barvaCervena)
+            prohra(barvaSuda)
+            prohra(barvaLicha)
+            prohra(barvaNizka)
+            prohra(barvaVysoka)
         Else
             Select Case jeCerna()
                 Case Not JE
-                    prohra(1)
-                    vyhra(0)
+                    prohra(barvaCerna)
+                    vyhra(barvaCervena)
                 Case JE
-                    vyhra(1)
-                    prohra(0)
+                    vyhra(barvaCerna)
+                    prohra(barvaCervena)
             End Select
             'cerna
             Select Case jeSude()
                 Case Not JE
-                    prohra(3)
-                    vyhra(2)
+                    prohra(barvaSuda)
+                    vyhra(barvaLicha)
                 Case JE
-                    vyhra(3)
-                    prohra(2)
+                    vyhra(barvaSuda)
+                    prohra(barvaLicha)
             End Select
             'liche
 
             '1-18
             Select Case jeNizka()
                 Case Not JE
-                    prohra(4)
-                    vyhra(5)
+                    prohra(barvaNizka)
+                    vyhra(barvaVysoka)
                 Case JE
-                    vyhra(4)
-                    prohra(5)
+                    vyhra(barvaNizka)
+                    prohra(barvaVysoka)
             End Select
             '19-36
         End If

@@ -53,40 +53,40 @@ Public Class systemVelkyMartingale
     Public Sub vypoctiTah()
         ''jeNula???
         If Me.jeNula() = True Then
-            Me.prohra(1)
-            Me.prohra(0)
-            Me.prohra(3)
-            Me.prohra(2)
-            Me.prohra(4)
-            Me.prohra(5)
+            Me.prohra(barvaCerna)
+            Me.prohra(barvaCervena)
+            Me.prohra(barvaSuda)
+            Me.prohra(barvaLicha)
+            Me.prohra(barvaNizka)
+            Me.prohra(barvaVysoka)
             Exit Sub
         End If
         ' Cerna Cervena  vsazka
         Dim cerna As Boolean = Me.jeCerna()
         If cerna = False Then
-            Me.prohra(1)
-            Me.vyhra(0)
+            Me.prohra(barvaCerna)
+            Me.vyhra(barvaCervena)
         ElseIf cerna = True Then
-            Me.vyhra(1)
-            Me.prohra(0)
+            Me.vyhra(barvaCerna)
+            Me.prohra(barvaCervena)
         End If
         ' Sude Liche
         Dim sude As Boolean = Me.jeSude()
         If sude = False Then
-            Me.prohra(3)
-            Me.vyhra(2)
+            Me.prohra(barvaSuda)
+            Me.vyhra(barvaLicha)
         ElseIf sude = True Then
-            Me.vyhra(3)
-            Me.prohra(2)
+            Me.vyhra(barvaSuda)
+            Me.prohra(barvaLicha)
         End If
         ' Vysoka Nizka
         Dim nizka As Boolean = Me.jeNizka()
         If nizka = False Then
-            Me.prohra(4)
-            Me.vyhra(5)
+            Me.prohra(barvaNizka)
+            Me.vyhra(barvaVysoka)
         ElseIf nizka = True Then
-            Me.vyhra(4)
-            Me.prohra(5)
+            Me.vyhra(barvaNizka)
+            Me.prohra(barvaVysoka)
         End If
     End Sub
     Public Sub vyhra(ByVal barva As Byte)
