@@ -47,32 +47,32 @@ Public Class antiMartingale
     ''' </summary>
     Private Sub RadioButton_suda_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_suda.CheckedChanged
         vyberTypuSazeni(My.Resources.barvafialova, My.Resources.jCesky.Suda, My.Resources.jAnglicky.Suda)
-        vyplnFormular(systemRulety.hra(3).serieAktualni, systemRulety.hra(3).serieProfit, systemRulety.hra(3).celkemProfit, systemRulety.hra(3).serieSazka)
+        vyplnFormular(systemRulety.hra(urciTah.barvaSuda).serieAktualni, systemRulety.hra(urciTah.barvaSuda).serieProfit, systemRulety.hra(urciTah.barvaSuda).celkemProfit, systemRulety.hra(urciTah.barvaSuda).serieSazka)
     End Sub
 
     Private Sub RadioButton_cerna_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_cerna.CheckedChanged
         vyberTypuSazeni(My.Resources.barvacerna, My.Resources.jCesky.Cerna, My.Resources.jAnglicky.Cerna)
-        vyplnFormular(systemRulety.hra(1).serieAktualni, systemRulety.hra(1).serieProfit, systemRulety.hra(1).celkemProfit, systemRulety.hra(1).serieSazka)
+        vyplnFormular(systemRulety.hra(urciTah.barvaCerna).serieAktualni, systemRulety.hra(urciTah.barvaCerna).serieProfit, systemRulety.hra(urciTah.barvaCerna).celkemProfit, systemRulety.hra(urciTah.barvaCerna).serieSazka)
     End Sub
 
     Private Sub RadioButton_cervena_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_cervena.CheckedChanged
         vyberTypuSazeni(My.Resources.barvacervena, My.Resources.jCesky.Cervena, My.Resources.jAnglicky.Cervena)
-        vyplnFormular(systemRulety.hra(0).serieAktualni, systemRulety.hra(0).serieProfit, systemRulety.hra(0).celkemProfit, systemRulety.hra(0).serieSazka)
+        vyplnFormular(systemRulety.hra(urciTah.barvaCervena).serieAktualni, systemRulety.hra(urciTah.barvaCervena).serieProfit, systemRulety.hra(urciTah.barvaCervena).celkemProfit, systemRulety.hra(urciTah.barvaCervena).serieSazka)
     End Sub
 
     Private Sub RadioButton_licha_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_licha.CheckedChanged
         vyberTypuSazeni(My.Resources.barvamodra, My.Resources.jCesky.Licha, My.Resources.jAnglicky.Licha)
-        vyplnFormular(systemRulety.hra(2).serieAktualni, systemRulety.hra(2).serieProfit, systemRulety.hra(2).celkemProfit, systemRulety.hra(2).serieSazka)
+        vyplnFormular(systemRulety.hra(urciTah.barvaLicha).serieAktualni, systemRulety.hra(urciTah.barvaLicha).serieProfit, systemRulety.hra(urciTah.barvaLicha).celkemProfit, systemRulety.hra(urciTah.barvaLicha).serieSazka)
     End Sub
 
     Private Sub RadioButton_nizka_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_nizka.CheckedChanged
         vyberTypuSazeni(My.Resources.barvaoraznzova, "1-18", "1-18")
-        vyplnFormular(systemRulety.hra(4).serieAktualni, systemRulety.hra(4).serieProfit, systemRulety.hra(4).celkemProfit, systemRulety.hra(4).serieSazka)
+        vyplnFormular(systemRulety.hra(urciTah.barvaNizka).serieAktualni, systemRulety.hra(urciTah.barvaNizka).serieProfit, systemRulety.hra(urciTah.barvaNizka).celkemProfit, systemRulety.hra(urciTah.barvaNizka).serieSazka)
     End Sub
 
     Private Sub RadioButton_vysoka_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_vysoka.CheckedChanged
         vyberTypuSazeni(My.Resources.barvazelena, "19-36", "19-36")
-        vyplnFormular(systemRulety.hra(5).serieAktualni, systemRulety.hra(5).serieProfit, systemRulety.hra(5).celkemProfit, systemRulety.hra(5).serieSazka)
+        vyplnFormular(systemRulety.hra(urciTah.barvaVysoka).serieAktualni, systemRulety.hra(urciTah.barvaVysoka).serieProfit, systemRulety.hra(urciTah.barvaVysoka).celkemProfit, systemRulety.hra(urciTah.barvaVysoka).serieSazka)
     End Sub
 
     ''' <summary>
@@ -81,18 +81,18 @@ Public Class antiMartingale
     ''' fills the labels.
     ''' </summary>
     Private Sub martingale_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        systemRulety.hra(3).zakladniSazka = prvniSazka
-        systemRulety.hra(3).ZakladniSerie = KolikSerieHrat
-        systemRulety.hra(2).zakladniSazka = prvniSazka
-        systemRulety.hra(2).ZakladniSerie = KolikSerieHrat
-        systemRulety.hra(1).zakladniSazka = prvniSazka
-        systemRulety.hra(1).ZakladniSerie = KolikSerieHrat
-        systemRulety.hra(0).zakladniSazka = prvniSazka
-        systemRulety.hra(0).ZakladniSerie = KolikSerieHrat
-        systemRulety.hra(4).zakladniSazka = prvniSazka
-        systemRulety.hra(4).ZakladniSerie = KolikSerieHrat
-        systemRulety.hra(5).zakladniSazka = prvniSazka
-        systemRulety.hra(5).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaSuda).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaSuda).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaLicha).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaLicha).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaCerna).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaCerna).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaCervena).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaCervena).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaNizka).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaNizka).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaVysoka).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaVysoka).ZakladniSerie = KolikSerieHrat
         RadioButton_cerna.Checked = True
     End Sub
 
@@ -104,22 +104,22 @@ Public Class antiMartingale
         systemRulety.tah = deklarace._cRuleta.vylosovaneCislo
         systemRulety.vypoctiTah()
         If RadioButton_suda.Checked Then
-            vyplnFormular(systemRulety.hra(3).serieAktualni, systemRulety.hra(3).serieProfit, systemRulety.hra(3).celkemProfit, systemRulety.hra(3).serieSazka)
+            vyplnFormular(systemRulety.hra(urciTah.barvaSuda).serieAktualni, systemRulety.hra(urciTah.barvaSuda).serieProfit, systemRulety.hra(urciTah.barvaSuda).celkemProfit, systemRulety.hra(urciTah.barvaSuda).serieSazka)
         End If
         If RadioButton_licha.Checked Then
-            vyplnFormular(systemRulety.hra(2).serieAktualni, systemRulety.hra(2).serieProfit, systemRulety.hra(2).celkemProfit, systemRulety.hra(2).serieSazka)
+            vyplnFormular(systemRulety.hra(urciTah.barvaLicha).serieAktualni, systemRulety.hra(urciTah.barvaLicha).serieProfit, systemRulety.hra(urciTah.barvaLicha).celkemProfit, systemRulety.hra(urciTah.barvaLicha).serieSazka)
         End If
         If RadioButton_cerna.Checked Then
-            vyplnFormular(systemRulety.hra(1).serieAktualni, systemRulety.hra(1).serieProfit, systemRulety.hra(1).celkemProfit, systemRulety.hra(1).serieSazka)
+            vyplnFormular(systemRulety.hra(urciTah.barvaCerna).serieAktualni, systemRulety.hra(urciTah.barvaCerna).serieProfit, systemRulety.hra(urciTah.barvaCerna).celkemProfit, systemRulety.hra(urciTah.barvaCerna).serieSazka)
         End If
         If RadioButton_cervena.Checked Then
-            vyplnFormular(systemRulety.hra(0).serieAktualni, systemRulety.hra(0).serieProfit, systemRulety.hra(0).celkemProfit, systemRulety.hra(0).serieSazka)
+            vyplnFormular(systemRulety.hra(urciTah.barvaCervena).serieAktualni, systemRulety.hra(urciTah.barvaCervena).serieProfit, systemRulety.hra(urciTah.barvaCervena).celkemProfit, systemRulety.hra(urciTah.barvaCervena).serieSazka)
         End If
         If RadioButton_nizka.Checked Then
-            vyplnFormular(systemRulety.hra(4).serieAktualni, systemRulety.hra(4).serieProfit, systemRulety.hra(4).celkemProfit, systemRulety.hra(4).serieSazka)
+            vyplnFormular(systemRulety.hra(urciTah.barvaNizka).serieAktualni, systemRulety.hra(urciTah.barvaNizka).serieProfit, systemRulety.hra(urciTah.barvaNizka).celkemProfit, systemRulety.hra(urciTah.barvaNizka).serieSazka)
         End If
         If RadioButton_vysoka.Checked Then
-            vyplnFormular(systemRulety.hra(5).serieAktualni, systemRulety.hra(5).serieProfit, systemRulety.hra(5).celkemProfit, systemRulety.hra(5).serieSazka)
+            vyplnFormular(systemRulety.hra(urciTah.barvaVysoka).serieAktualni, systemRulety.hra(urciTah.barvaVysoka).serieProfit, systemRulety.hra(urciTah.barvaVysoka).celkemProfit, systemRulety.hra(urciTah.barvaVysoka).serieSazka)
         End If
     End Sub
 
@@ -164,12 +164,12 @@ Public Class antiMartingale
     ''' discards the progress and profit of every bet.
     ''' </summary>
     Private Sub NumericUpDown_kolik_serii_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_kolik_serii.ValueChanged
-        systemRulety.hra(3).ZakladniSerie = KolikSerieHrat
-        systemRulety.hra(2).ZakladniSerie = KolikSerieHrat
-        systemRulety.hra(1).ZakladniSerie = KolikSerieHrat
-        systemRulety.hra(0).ZakladniSerie = KolikSerieHrat
-        systemRulety.hra(4).ZakladniSerie = KolikSerieHrat
-        systemRulety.hra(5).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaSuda).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaLicha).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaCerna).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaCervena).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaNizka).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaVysoka).ZakladniSerie = KolikSerieHrat
 
         systemRulety.vynulujVse()
         vymazCislaNaFormulari()
@@ -179,12 +179,12 @@ Public Class antiMartingale
     ''' A new first stake is handled the same way: all six games get it, then all of them are reset.
     ''' </summary>
     Private Sub NumericUpDown_prvni_sazka_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_prvni_sazka.ValueChanged
-        systemRulety.hra(3).zakladniSazka = prvniSazka
-        systemRulety.hra(2).zakladniSazka = prvniSazka
-        systemRulety.hra(1).zakladniSazka = prvniSazka
-        systemRulety.hra(0).zakladniSazka = prvniSazka
-        systemRulety.hra(4).zakladniSazka = prvniSazka
-        systemRulety.hra(5).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaSuda).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaLicha).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaCerna).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaCervena).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaNizka).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaVysoka).zakladniSazka = prvniSazka
 
         systemRulety.vynulujVse()
         vymazCislaNaFormulari()

@@ -51,7 +51,7 @@ Public Class fibonacci
         Me.vyberTypuSazeni(My.Resources.barvafialova, My.Resources.jCesky.Suda, My.Resources.jAnglicky.Suda)
 
 
-        vyplnFormular(systemRulety.hra(3).serieAktualni, systemRulety.hra(3).serieProfit, systemRulety.hra(3).celkemProfit, systemRulety.hra(3).serieSazka)
+        vyplnFormular(systemRulety.hra(urciTah.barvaSuda).serieAktualni, systemRulety.hra(urciTah.barvaSuda).serieProfit, systemRulety.hra(urciTah.barvaSuda).celkemProfit, systemRulety.hra(urciTah.barvaSuda).serieSazka)
     End Sub
 
    
@@ -61,14 +61,14 @@ Public Class fibonacci
         vyberTypuSazeni(My.Resources.barvacerna, My.Resources.jCesky.Cerna, My.Resources.jAnglicky.Cerna)
 
 
-        vyplnFormular(systemRulety.hra(1).serieAktualni, systemRulety.hra(1).serieProfit, systemRulety.hra(1).celkemProfit, systemRulety.hra(1).serieSazka)
+        vyplnFormular(systemRulety.hra(urciTah.barvaCerna).serieAktualni, systemRulety.hra(urciTah.barvaCerna).serieProfit, systemRulety.hra(urciTah.barvaCerna).celkemProfit, systemRulety.hra(urciTah.barvaCerna).serieSazka)
     End Sub
 
     Private Sub RadioButton_cervena_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_cervena.CheckedChanged
         vyberTypuSazeni(My.Resources.barvacervena, My.Resources.jCesky.Cervena, My.Resources.jAnglicky.Cervena)
 
 
-        vyplnFormular(systemRulety.hra(0).serieAktualni, systemRulety.hra(0).serieProfit, systemRulety.hra(0).celkemProfit, systemRulety.hra(0).serieSazka)
+        vyplnFormular(systemRulety.hra(urciTah.barvaCervena).serieAktualni, systemRulety.hra(urciTah.barvaCervena).serieProfit, systemRulety.hra(urciTah.barvaCervena).celkemProfit, systemRulety.hra(urciTah.barvaCervena).serieSazka)
     End Sub
 
     Private Sub RadioButton_licha_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_licha.CheckedChanged
@@ -77,19 +77,19 @@ Public Class fibonacci
         vyberTypuSazeni(My.Resources.barvamodra, My.Resources.jCesky.Licha, My.Resources.jAnglicky.Licha)
 
 
-        vyplnFormular(systemRulety.hra(2).serieAktualni, systemRulety.hra(2).serieProfit, systemRulety.hra(2).celkemProfit, systemRulety.hra(2).serieSazka)
+        vyplnFormular(systemRulety.hra(urciTah.barvaLicha).serieAktualni, systemRulety.hra(urciTah.barvaLicha).serieProfit, systemRulety.hra(urciTah.barvaLicha).celkemProfit, systemRulety.hra(urciTah.barvaLicha).serieSazka)
     End Sub
 
     Private Sub RadioButton_nizka_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_nizka.CheckedChanged
         ' Number ranges read the same in both languages.
         vyberTypuSazeni(My.Resources.barvaoraznzova, "1-18", "1-18")
-        vyplnFormular(systemRulety.hra(4).serieAktualni, systemRulety.hra(4).serieProfit, systemRulety.hra(4).celkemProfit, systemRulety.hra(4).serieSazka)
+        vyplnFormular(systemRulety.hra(urciTah.barvaNizka).serieAktualni, systemRulety.hra(urciTah.barvaNizka).serieProfit, systemRulety.hra(urciTah.barvaNizka).celkemProfit, systemRulety.hra(urciTah.barvaNizka).serieSazka)
 
     End Sub
     Private Sub RadioButton_vysoka_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_vysoka.CheckedChanged
         vyberTypuSazeni(My.Resources.barvazelena, "19-36", "19-36")
 
-        vyplnFormular(systemRulety.hra(5).serieAktualni, systemRulety.hra(5).serieProfit, systemRulety.hra(5).celkemProfit, systemRulety.hra(5).serieSazka)
+        vyplnFormular(systemRulety.hra(urciTah.barvaVysoka).serieAktualni, systemRulety.hra(urciTah.barvaVysoka).serieProfit, systemRulety.hra(urciTah.barvaVysoka).celkemProfit, systemRulety.hra(urciTah.barvaVysoka).serieSazka)
 
     End Sub
   
@@ -100,23 +100,23 @@ Public Class fibonacci
     ''' </summary>
     Private Sub martingale_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        systemRulety.hra(3).zakladniSazka = prvniSazka
-        systemRulety.hra(3).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaSuda).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaSuda).ZakladniSerie = KolikSerieHrat
 
-        systemRulety.hra(2).zakladniSazka = prvniSazka
-        systemRulety.hra(2).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaLicha).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaLicha).ZakladniSerie = KolikSerieHrat
 
-        systemRulety.hra(1).zakladniSazka = prvniSazka
-        systemRulety.hra(1).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaCerna).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaCerna).ZakladniSerie = KolikSerieHrat
 
-        systemRulety.hra(0).zakladniSazka = prvniSazka
-        systemRulety.hra(0).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaCervena).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaCervena).ZakladniSerie = KolikSerieHrat
 
-        systemRulety.hra(4).zakladniSazka = prvniSazka
-        systemRulety.hra(4).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaNizka).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaNizka).ZakladniSerie = KolikSerieHrat
 
-        systemRulety.hra(5).zakladniSazka = prvniSazka
-        systemRulety.hra(5).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaVysoka).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaVysoka).ZakladniSerie = KolikSerieHrat
 
         RadioButton_cerna.Checked() = True
 
@@ -131,13 +131,13 @@ Public Class fibonacci
         systemRulety.vypoctiTah()
 
 
-        If RadioButton_suda.Checked() Then vyplnFormular(systemRulety.hra(3).serieAktualni, systemRulety.hra(3).serieProfit, systemRulety.hra(3).celkemProfit, systemRulety.hra(3).serieSazka)
-        If RadioButton_licha.Checked() Then vyplnFormular(systemRulety.hra(2).serieAktualni, systemRulety.hra(2).serieProfit, systemRulety.hra(2).celkemProfit, systemRulety.hra(2).serieSazka)
-        If RadioButton_cerna.Checked() Then vyplnFormular(systemRulety.hra(1).serieAktualni, systemRulety.hra(1).serieProfit, systemRulety.hra(1).celkemProfit, systemRulety.hra(1).serieSazka)
-        If RadioButton_cervena.Checked() Then vyplnFormular(systemRulety.hra(0).serieAktualni, systemRulety.hra(0).serieProfit, systemRulety.hra(0).celkemProfit, systemRulety.hra(0).serieSazka)
+        If RadioButton_suda.Checked() Then vyplnFormular(systemRulety.hra(urciTah.barvaSuda).serieAktualni, systemRulety.hra(urciTah.barvaSuda).serieProfit, systemRulety.hra(urciTah.barvaSuda).celkemProfit, systemRulety.hra(urciTah.barvaSuda).serieSazka)
+        If RadioButton_licha.Checked() Then vyplnFormular(systemRulety.hra(urciTah.barvaLicha).serieAktualni, systemRulety.hra(urciTah.barvaLicha).serieProfit, systemRulety.hra(urciTah.barvaLicha).celkemProfit, systemRulety.hra(urciTah.barvaLicha).serieSazka)
+        If RadioButton_cerna.Checked() Then vyplnFormular(systemRulety.hra(urciTah.barvaCerna).serieAktualni, systemRulety.hra(urciTah.barvaCerna).serieProfit, systemRulety.hra(urciTah.barvaCerna).celkemProfit, systemRulety.hra(urciTah.barvaCerna).serieSazka)
+        If RadioButton_cervena.Checked() Then vyplnFormular(systemRulety.hra(urciTah.barvaCervena).serieAktualni, systemRulety.hra(urciTah.barvaCervena).serieProfit, systemRulety.hra(urciTah.barvaCervena).celkemProfit, systemRulety.hra(urciTah.barvaCervena).serieSazka)
 
-        If RadioButton_nizka.Checked() Then vyplnFormular(systemRulety.hra(4).serieAktualni, systemRulety.hra(4).serieProfit, systemRulety.hra(4).celkemProfit, systemRulety.hra(4).serieSazka)
-        If RadioButton_vysoka.Checked() Then vyplnFormular(systemRulety.hra(5).serieAktualni, systemRulety.hra(5).serieProfit, systemRulety.hra(5).celkemProfit, systemRulety.hra(5).serieSazka)
+        If RadioButton_nizka.Checked() Then vyplnFormular(systemRulety.hra(urciTah.barvaNizka).serieAktualni, systemRulety.hra(urciTah.barvaNizka).serieProfit, systemRulety.hra(urciTah.barvaNizka).celkemProfit, systemRulety.hra(urciTah.barvaNizka).serieSazka)
+        If RadioButton_vysoka.Checked() Then vyplnFormular(systemRulety.hra(urciTah.barvaVysoka).serieAktualni, systemRulety.hra(urciTah.barvaVysoka).serieProfit, systemRulety.hra(urciTah.barvaVysoka).celkemProfit, systemRulety.hra(urciTah.barvaVysoka).serieSazka)
 
 
     End Sub
@@ -195,12 +195,12 @@ Public Class fibonacci
     ''' and switched to black.
     ''' </summary>
     Private Sub NumericUpDown_kolik_serii_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_kolik_serii.ValueChanged
-        systemRulety.hra(3).ZakladniSerie = KolikSerieHrat
-        systemRulety.hra(2).ZakladniSerie = KolikSerieHrat
-        systemRulety.hra(1).ZakladniSerie = KolikSerieHrat
-        systemRulety.hra(0).ZakladniSerie = KolikSerieHrat
-        systemRulety.hra(4).ZakladniSerie = KolikSerieHrat
-        systemRulety.hra(5).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaSuda).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaLicha).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaCerna).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaCervena).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaNizka).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaVysoka).ZakladniSerie = KolikSerieHrat
         systemRulety.vynulujVse()
         vymazCislaNaFormulari()
     End Sub
@@ -210,12 +210,12 @@ Public Class fibonacci
     ''' </summary>
     Private Sub NumericUpDown_prvni_sazka_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_prvni_sazka.ValueChanged
 
-        systemRulety.hra(3).zakladniSazka = prvniSazka
-        systemRulety.hra(2).zakladniSazka = prvniSazka
-        systemRulety.hra(1).zakladniSazka = prvniSazka
-        systemRulety.hra(0).zakladniSazka = prvniSazka
-        systemRulety.hra(4).zakladniSazka = prvniSazka
-        systemRulety.hra(5).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaSuda).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaLicha).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaCerna).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaCervena).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaNizka).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaVysoka).zakladniSazka = prvniSazka
         systemRulety.vynulujVse()
         vymazCislaNaFormulari()
     End Sub

@@ -43,49 +43,49 @@ Public Class velkyMartingale
     ''' </summary>
     Private Sub RadioButton_suda_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton_suda.CheckedChanged
         vyberTypuSazeni(My.Resources.barvafialova, My.Resources.jCesky.Suda, My.Resources.jAnglicky.Suda)
-        vyplnFormular(systemRulety.hra(3).serieAktualni, systemRulety.hra(3).serieProfit, systemRulety.hra(3).celkemProfit, systemRulety.hra(3).serieSazka)
+        vyplnFormular(systemRulety.hra(urciTah.barvaSuda).serieAktualni, systemRulety.hra(urciTah.barvaSuda).serieProfit, systemRulety.hra(urciTah.barvaSuda).celkemProfit, systemRulety.hra(urciTah.barvaSuda).serieSazka)
     End Sub
 
     Private Sub RadioButton_cerna_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton_cerna.CheckedChanged
         vyberTypuSazeni(My.Resources.barvacerna, My.Resources.jCesky.Cerna, My.Resources.jAnglicky.Cerna)
-        vyplnFormular(systemRulety.hra(1).serieAktualni, systemRulety.hra(1).serieProfit, systemRulety.hra(1).celkemProfit, systemRulety.hra(1).serieSazka)
+        vyplnFormular(systemRulety.hra(urciTah.barvaCerna).serieAktualni, systemRulety.hra(urciTah.barvaCerna).serieProfit, systemRulety.hra(urciTah.barvaCerna).celkemProfit, systemRulety.hra(urciTah.barvaCerna).serieSazka)
     End Sub
 
     Private Sub RadioButton_cervena_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton_cervena.CheckedChanged
         vyberTypuSazeni(My.Resources.barvacervena, My.Resources.jCesky.Cervena, My.Resources.jAnglicky.Cervena)
-        vyplnFormular(systemRulety.hra(0).serieAktualni, systemRulety.hra(0).serieProfit, systemRulety.hra(0).celkemProfit, systemRulety.hra(0).serieSazka)
+        vyplnFormular(systemRulety.hra(urciTah.barvaCervena).serieAktualni, systemRulety.hra(urciTah.barvaCervena).serieProfit, systemRulety.hra(urciTah.barvaCervena).celkemProfit, systemRulety.hra(urciTah.barvaCervena).serieSazka)
     End Sub
 
     Private Sub RadioButton_licha_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton_licha.CheckedChanged
         vyberTypuSazeni(My.Resources.barvamodra, My.Resources.jCesky.Licha, My.Resources.jAnglicky.Licha)
-        vyplnFormular(systemRulety.hra(2).serieAktualni, systemRulety.hra(2).serieProfit, systemRulety.hra(2).celkemProfit, systemRulety.hra(2).serieSazka)
+        vyplnFormular(systemRulety.hra(urciTah.barvaLicha).serieAktualni, systemRulety.hra(urciTah.barvaLicha).serieProfit, systemRulety.hra(urciTah.barvaLicha).celkemProfit, systemRulety.hra(urciTah.barvaLicha).serieSazka)
     End Sub
 
     Private Sub RadioButton_nizka_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton_nizka.CheckedChanged
         vyberTypuSazeni(My.Resources.barvaoraznzova, "1-18", "1-18")
-        vyplnFormular(systemRulety.hra(4).serieAktualni, systemRulety.hra(4).serieProfit, systemRulety.hra(4).celkemProfit, systemRulety.hra(4).serieSazka)
+        vyplnFormular(systemRulety.hra(urciTah.barvaNizka).serieAktualni, systemRulety.hra(urciTah.barvaNizka).serieProfit, systemRulety.hra(urciTah.barvaNizka).celkemProfit, systemRulety.hra(urciTah.barvaNizka).serieSazka)
     End Sub
 
     Private Sub RadioButton_vysoka_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton_vysoka.CheckedChanged
         vyberTypuSazeni(My.Resources.barvazelena, "19-36", "19-36")
-        vyplnFormular(systemRulety.hra(5).serieAktualni, systemRulety.hra(5).serieProfit, systemRulety.hra(5).celkemProfit, systemRulety.hra(5).serieSazka)
+        vyplnFormular(systemRulety.hra(urciTah.barvaVysoka).serieAktualni, systemRulety.hra(urciTah.barvaVysoka).serieProfit, systemRulety.hra(urciTah.barvaVysoka).celkemProfit, systemRulety.hra(urciTah.barvaVysoka).serieSazka)
     End Sub
 
     Private Sub martingale_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' All six games get the configured stake and length before black is checked, so the first
         ' display already uses them.
-        systemRulety.hra(3).zakladniSazka = prvniSazka
-        systemRulety.hra(3).ZakladniSerie = KolikSerieHrat
-        systemRulety.hra(2).zakladniSazka = prvniSazka
-        systemRulety.hra(2).ZakladniSerie = KolikSerieHrat
-        systemRulety.hra(1).zakladniSazka = prvniSazka
-        systemRulety.hra(1).ZakladniSerie = KolikSerieHrat
-        systemRulety.hra(0).zakladniSazka = prvniSazka
-        systemRulety.hra(0).ZakladniSerie = KolikSerieHrat
-        systemRulety.hra(4).zakladniSazka = prvniSazka
-        systemRulety.hra(4).ZakladniSerie = KolikSerieHrat
-        systemRulety.hra(5).zakladniSazka = prvniSazka
-        systemRulety.hra(5).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaSuda).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaSuda).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaLicha).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaLicha).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaCerna).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaCerna).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaCervena).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaCervena).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaNizka).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaNizka).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaVysoka).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaVysoka).ZakladniSerie = KolikSerieHrat
         ' Checking black raises its CheckedChanged, which sets the background and fills the
         ' labels.
         RadioButton_cerna.Checked = True
@@ -99,12 +99,12 @@ Public Class velkyMartingale
 
         ' Only the checked bet is displayed. The indices must match those in the radio button
         ' handlers.
-        If RadioButton_suda.Checked = True Then vyplnFormular(systemRulety.hra(3).serieAktualni, systemRulety.hra(3).serieProfit, systemRulety.hra(3).celkemProfit, systemRulety.hra(3).serieSazka)
-        If RadioButton_licha.Checked = True Then vyplnFormular(systemRulety.hra(2).serieAktualni, systemRulety.hra(2).serieProfit, systemRulety.hra(2).celkemProfit, systemRulety.hra(2).serieSazka)
-        If RadioButton_cerna.Checked = True Then vyplnFormular(systemRulety.hra(1).serieAktualni, systemRulety.hra(1).serieProfit, systemRulety.hra(1).celkemProfit, systemRulety.hra(1).serieSazka)
-        If RadioButton_cervena.Checked = True Then vyplnFormular(systemRulety.hra(0).serieAktualni, systemRulety.hra(0).serieProfit, systemRulety.hra(0).celkemProfit, systemRulety.hra(0).serieSazka)
-        If RadioButton_nizka.Checked = True Then vyplnFormular(systemRulety.hra(4).serieAktualni, systemRulety.hra(4).serieProfit, systemRulety.hra(4).celkemProfit, systemRulety.hra(4).serieSazka)
-        If RadioButton_vysoka.Checked = True Then vyplnFormular(systemRulety.hra(5).serieAktualni, systemRulety.hra(5).serieProfit, systemRulety.hra(5).celkemProfit, systemRulety.hra(5).serieSazka)
+        If RadioButton_suda.Checked = True Then vyplnFormular(systemRulety.hra(urciTah.barvaSuda).serieAktualni, systemRulety.hra(urciTah.barvaSuda).serieProfit, systemRulety.hra(urciTah.barvaSuda).celkemProfit, systemRulety.hra(urciTah.barvaSuda).serieSazka)
+        If RadioButton_licha.Checked = True Then vyplnFormular(systemRulety.hra(urciTah.barvaLicha).serieAktualni, systemRulety.hra(urciTah.barvaLicha).serieProfit, systemRulety.hra(urciTah.barvaLicha).celkemProfit, systemRulety.hra(urciTah.barvaLicha).serieSazka)
+        If RadioButton_cerna.Checked = True Then vyplnFormular(systemRulety.hra(urciTah.barvaCerna).serieAktualni, systemRulety.hra(urciTah.barvaCerna).serieProfit, systemRulety.hra(urciTah.barvaCerna).celkemProfit, systemRulety.hra(urciTah.barvaCerna).serieSazka)
+        If RadioButton_cervena.Checked = True Then vyplnFormular(systemRulety.hra(urciTah.barvaCervena).serieAktualni, systemRulety.hra(urciTah.barvaCervena).serieProfit, systemRulety.hra(urciTah.barvaCervena).celkemProfit, systemRulety.hra(urciTah.barvaCervena).serieSazka)
+        If RadioButton_nizka.Checked = True Then vyplnFormular(systemRulety.hra(urciTah.barvaNizka).serieAktualni, systemRulety.hra(urciTah.barvaNizka).serieProfit, systemRulety.hra(urciTah.barvaNizka).celkemProfit, systemRulety.hra(urciTah.barvaNizka).serieSazka)
+        If RadioButton_vysoka.Checked = True Then vyplnFormular(systemRulety.hra(urciTah.barvaVysoka).serieAktualni, systemRulety.hra(urciTah.barvaVysoka).serieProfit, systemRulety.hra(urciTah.barvaVysoka).celkemProfit, systemRulety.hra(urciTah.barvaVysoka).serieSazka)
     End Sub
 
     Private Sub vyplnFormular(ByVal serieaktualni As Byte, ByVal serieProfit As Single, ByVal celkemProfit As Single, ByVal serieSazka As Single)
@@ -146,12 +146,12 @@ Public Class velkyMartingale
     ''' all are reset and the display is refreshed.
     ''' </summary>
     Private Sub NumericUpDown_kolik_serii_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_kolik_serii.ValueChanged
-        systemRulety.hra(3).ZakladniSerie = KolikSerieHrat
-        systemRulety.hra(2).ZakladniSerie = KolikSerieHrat
-        systemRulety.hra(1).ZakladniSerie = KolikSerieHrat
-        systemRulety.hra(0).ZakladniSerie = KolikSerieHrat
-        systemRulety.hra(4).ZakladniSerie = KolikSerieHrat
-        systemRulety.hra(5).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaSuda).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaLicha).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaCerna).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaCervena).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaNizka).ZakladniSerie = KolikSerieHrat
+        systemRulety.hra(urciTah.barvaVysoka).ZakladniSerie = KolikSerieHrat
         systemRulety.vynulujVse()
         vymazCislaNaFormulari()
     End Sub
@@ -160,12 +160,12 @@ Public Class velkyMartingale
     ''' refresh.
     ''' </summary>
     Private Sub NumericUpDown_prvni_sazka_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_prvni_sazka.ValueChanged
-        systemRulety.hra(3).zakladniSazka = prvniSazka
-        systemRulety.hra(2).zakladniSazka = prvniSazka
-        systemRulety.hra(1).zakladniSazka = prvniSazka
-        systemRulety.hra(0).zakladniSazka = prvniSazka
-        systemRulety.hra(4).zakladniSazka = prvniSazka
-        systemRulety.hra(5).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaSuda).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaLicha).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaCerna).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaCervena).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaNizka).zakladniSazka = prvniSazka
+        systemRulety.hra(urciTah.barvaVysoka).zakladniSazka = prvniSazka
         systemRulety.vynulujVse()
         vymazCislaNaFormulari()
     End Sub

@@ -170,11 +170,11 @@ Public Class SystemyTest
         ' Red alone gets base 20. It loses its first 10 and goes on with its own second term.
         pripravPanel(_cFibonacci, 10, 5)
         pripravPanel(_cAntiFibonacci, 10, 5)
-        _cFibonacci.systemRulety.hra(0).zakladniSazka = 20
-        _cAntiFibonacci.systemRulety.hra(0).zakladniSazka = 20
+        _cFibonacci.systemRulety.hra(urciTah.barvaCervena).zakladniSazka = 20
+        _cAntiFibonacci.systemRulety.hra(urciTah.barvaCervena).zakladniSazka = 20
         roztoc(2)
-        Assert.Equal(20.0F, _cFibonacci.systemRulety.hra(0).serieSazka)
-        Assert.Equal(20.0F, _cAntiFibonacci.systemRulety.hra(0).serieSazka)
+        Assert.Equal(20.0F, _cFibonacci.systemRulety.hra(urciTah.barvaCervena).serieSazka)
+        Assert.Equal(20.0F, _cAntiFibonacci.systemRulety.hra(urciTah.barvaCervena).serieSazka)
         ' Base 9999 over 30 steps reaches terms past Integer's range; black loses once.
         pripravPanel(_cFibonacci, 9999, 30)
         pripravPanel(_cAntiFibonacci, 9999, 30)
