@@ -271,7 +271,6 @@ Public Class ruleta
 
             Dim StahnutyText As String = "0"
             Dim CtuciSe As String = Nothing
-            Dim Cislo As Byte = 0
 
             Try
                 StahnutyText = My.Computer.FileSystem.ReadAllText(OpenFileDialog1.FileName)
