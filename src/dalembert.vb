@@ -121,7 +121,7 @@ Public Class dalembert
     End Sub
     ''' <summary>
     ''' An all-# format prints nothing for zero, so zero is written as "0" explicitly. Other values
-    ''' are rounded to whole units and grouped with a literal space, e.g. 1150 gives "1 150" and
+    ''' are rounded to whole units and grouped with a space, e.g. 1150 gives "1 150" and
     ''' -1150 gives "-1 150".
     ''' </summary>
     Private Sub vyplnFormular(ByVal serieaktualni As Byte, ByVal serieProfit As Single, ByVal celkemProfit As Single, ByVal serieSazka As Single)

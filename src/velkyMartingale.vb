@@ -115,8 +115,8 @@ Public Class velkyMartingale
         If serieProfit = 0 Then
             LabelSerieProfit.Text = "0"
         Else
-            ' Decimals are rounded away and the space is a literal in the pattern. For example,
-            ' -1150 gives "-1 150".
+            ' Decimals are rounded away and tisiceMezerou groups thousands with a space. For
+            ' example, -1150 gives "-1 150".
             LabelSerieProfit.Text = serieProfit.ToString("#,###", tisiceMezerou)
         End If
         ' Celkový profit.
